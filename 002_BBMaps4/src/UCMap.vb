@@ -1,0 +1,1793 @@
+Option Explicit On
+
+Imports System.Drawing
+Imports System.Drawing.Imaging
+
+''' <summary>
+''' Shows an award map in PanelMap. Overlay awards get a base image with one overlay per reference.
+''' TOP_FIELDS_SQUARES gets a field or square grid painted in confirmation colours. The award type
+''' is fixed by the constructor.
+''' </summary>
+Public Class UCMap
+
+#Region "Definizioni"
+
+    Dim imageWorld As Image
+    ''' <summary>
+    ''' Only values with a Case in LoadMaps build a map there.
+    ''' </summary>
+    Public Enum tipoAward
+        BCA
+        C19D
+        CANADAWARD
+        CASHOTA
+        CCA
+        CCC
+        CDM
+        CISA
+        CORA
+        COTA_RUSSIA
+        CQ_DX
+        DAI
+        DCE
+        DCI
+        DCIN
+        DCS
+        DDFM
+        DIA
+        DIE
+        DIEI
+        DFCF
+        DIFM
+        DME
+        DMI
+        DPF
+        DLI
+        DXCC_STATUS
+        DXCC_MIXED
+        DXCC_PHONE
+        DXCC_CW
+        DXCC_RTTY
+        DXCC_SAT
+        DLD
+        EURA
+        GCOTA
+        GIA
+        H26
+        HOLYLAND
+        IFFA
+        IIA
+        IOTA
+        IOCA
+        IOSA
+        JCC
+        JCG
+        LIGHTHOUSES
+        MIA
+        MMIL
+        POLSKA
+        RDA
+        SCA
+        SPPA
+        TOP_BAND
+        TOP_LIST
+        TOP_MODE
+        TOP_FIELDS_SQUARES
+        TPEA
+        TRA
+        URDA
+        USA_CA
+        USISL
+        WAHUC
+        WABRA
+        WAC
+        WACE
+        WAIP
+        WAJA
+        WALA
+        WANCA
+        WAS
+        WASA
+        WASL
+        WAU
+        WAZ
+        WFF
+        WPX
+        WAB
+        WABP
+        RAAG
+        ROMANIA
+        ATDA 'turchia
+        OK_COUNTIES_AWARD
+        SLOVENSKO
+    End Enum
+
+    ''' <summary>
+    ''' Holds the composed map shown in PanelMap. LoadMaps and the combo handler replace its Image,
+    ''' and the save button writes that Image.
+    ''' </summary>
+    Public Viewer As netPicview
+    ''' <summary>
+    ''' The value written to Viewer.CurZoom by the zoom buttons and by the fit-to-height step that
+    ''' runs after each map is built.
+    ''' </summary>
+    Public nZoom As Single
+
+    ''' <summary>
+    ''' Overlays that NewPicture draws on top of every base map, the grid maps included. LoadMaps
+    ''' clears it first.
+    ''' </summary>
+    Private ImageList As List(Of Image)
+    ''' <summary>
+    ''' The list last passed to LoadMaps. The grid painters test it with ArrayList.Contains, which
+    ''' compares with Equals. Entries must therefore be Strings spelled exactly like the keys built
+    ''' there, for example "JNcfm" or "JN37ncfm".
+    ''' </summary>
+    Private nReferenceList As ArrayList
+    ''' <summary>
+    ''' Set once in the constructor. It picks the resource set in LoadMaps and decides whether the
+    ''' combo is shown.
+    ''' </summary>
+    Private nAwdType As tipoAward
+#End Region
+
+
+    Public Sub New(ByVal value As tipoAward)
+
+        ' La chiamata è richiesta da Progettazione Windows Form.
+        InitializeComponent()
+
+        ' Aggiungere le eventuali istruzioni di inizializzazione dopo la chiamata a InitializeComponent().
+        nAwdType = value
+        ' Built after InitializeComponent because PanelMap must already exist.
+        Viewer = New netPicview(Me.PanelMap, Nothing)
+        Viewer.MinZoom = 0.1
+        Viewer.MaxZoom = 10
+        nZoom = Viewer.CurZoom * 100
+        ImageList = New List(Of Image)
+
+        ' The combo item order is the contract with CmbMapsLoc_SelectedIndexChanged: indexes 0 to
+        ' 6 are field maps and 7 to 12 are square maps, in the same continent order. Adding or
+        ' moving an item means updating the Select Case there. There is no world squares entry, so
+        ' index 7 is SQUARES EUROPE.
+        If nAwdType = tipoAward.TOP_FIELDS_SQUARES Then
+            'TOP_FIELDS
+            Me.cmbmapsloc.Items.Add("FIELDS WORLD")
+            Me.cmbmapsloc.Items.Add("FIELDS EUROPE")
+            Me.cmbmapsloc.Items.Add("FIELDS AFRICA")
+            Me.cmbmapsloc.Items.Add("FIELDS ASIA")
+            Me.cmbmapsloc.Items.Add("FIELDS NORTH AMERICA")
+            Me.cmbmapsloc.Items.Add("FIELDS SOUTH AMERICA")
+            Me.cmbmapsloc.Items.Add("FIELDS OCEANIA")
+
+            'TOP_SQUARES
+            Me.cmbmapsloc.Items.Add("SQUARES EUROPE")
+            Me.cmbmapsloc.Items.Add("SQUARES AFRICA")
+            Me.cmbmapsloc.Items.Add("SQUARES ASIA")
+            Me.cmbmapsloc.Items.Add("SQUARES NORTH AMERICA")
+            Me.cmbmapsloc.Items.Add("SQUARES SOUTH AMERICA")
+            Me.cmbmapsloc.Items.Add("SQUARES OCEANIA")
+        Else
+            ' Other awards use one fixed base map, so there is nothing to choose.
+            Me.cmbmapsloc.Visible = False
+        End If
+
+    End Sub
+
+#Region "Zoom Events"
+
+    Private Sub BtnZoomOutClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnzoomout.Click
+        ' The check runs before the step, so a click at exactly 0.1 still goes through and writes
+        ' 0.05.
+        If nZoom < 0.1 Then Exit Sub
+        nZoom -= 0.05
+        Viewer.CurZoom = nZoom
+    End Sub
+
+    Private Sub BtnZoomInClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnzoomin.Click
+        ' The check runs before the step, so a click at exactly 10 still goes through and writes
+        ' 10.05.
+        If nZoom > 10 Then Exit Sub
+        nZoom += 0.05
+        Viewer.CurZoom = nZoom
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' Copies the base map into a new Bitmap and draws every ImageList overlay on the copy. Each
+    ''' overlay goes at the origin at its own pixel size, so overlays must match the base image in
+    ''' size and alignment. The base image itself is not drawn on.
+    ''' </summary>
+    Private Function NewPicture(ByVal BaseMap As Image) As Bitmap
+        Dim ritorno As New Bitmap(BaseMap)
+        Dim gd As Graphics = Graphics.FromImage(ritorno)
+        For Each f As Image In ImageList
+            Try
+                ' An unknown reference name gives Nothing from ResourceManager.GetObject, and
+                ' DrawImage then throws. The empty catch skips that overlay, so one unknown
+                ' reference does not stop the others.
+                gd.DrawImage(f, 0, 0)
+
+            Catch ex As Exception
+
+            End Try
+        Next
+        Return ritorno
+    End Function
+
+#Region "tools Events"
+    ''' <summary>
+    ''' Saves Viewer.Image, the bitmap last composed by LoadMaps or the combo handler.
+    ''' </summary>
+    Private Sub BtnPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnsave.Click
+        Dim SFD As New SaveFileDialog()
+        SFD.Filter = "Image files (*.gif)|*.gif"
+        SFD.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        SFD.FileName = "image.gif"
+
+        ' Cancelling the dialog writes nothing.
+        If SFD.ShowDialog() = DialogResult.OK Then
+            ' GIF stores at most 256 colours, so the saved file can lose shading from the base
+            ' map.
+            Me.Viewer.Image.Save(SFD.FileName, ImageFormat.Gif)
+        End If
+    End Sub
+
+    
+#End Region
+
+#Region "passo riferimenti cfm"
+
+    ''' <summary>
+    ''' Rebuilds the map from ReferenceList. For overlay awards each item names a resource in that
+    ''' award's resource set. For TOP_FIELDS_SQUARES the items are the "cfm" and "ncfm" keys read by
+    ''' the grid painters.
+    ''' </summary>
+    Public Sub LoadMaps(ByVal ReferenceList As ArrayList)
+        Dim i As Int16 = 0
+        ' Cleared first so overlays from an earlier call never carry over. For TOP_FIELDS_SQUARES
+        ' it stays empty, so the grid maps get no overlays.
+        ImageList.Clear()
+        ' Must be stored before the Select, because the TOP_FIELDS_SQUARES case triggers the
+        ' painters and they read this field.
+        nReferenceList = ReferenceList
+        Select Case nAwdType
+
+            Case UCMap.tipoAward.TPEA
+                ' Each item is cast to String and looked up by name. An unknown name adds Nothing,
+                ' which NewPicture skips.
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResTPEA.ResourceManager.GetObject(CType(nReferenceList(i), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResTPEA.TPEA)
+
+            Case UCMap.tipoAward.WAJA
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResWAJA.ResourceManager.GetObject(CType(nReferenceList(i), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResWAJA.WAJA)
+
+            Case UCMap.tipoAward.CANADAWARD
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResCanada.ResourceManager.GetObject(CType(nReferenceList(i), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResCanada.canada)
+
+            Case UCMap.tipoAward.WALA
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResWala.ResourceManager.GetObject(CType(nReferenceList(i), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResWala.WALA)
+
+            Case UCMap.tipoAward.WASA
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResWASA.ResourceManager.GetObject(CType(nReferenceList(i), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResWASA.sweden)
+
+            Case UCMap.tipoAward.TOP_FIELDS_SQUARES
+                ' Setting the index raises CmbMapsLoc_SelectedIndexChanged, which builds and shows
+                ' the world fields map.
+                Me.cmbmapsloc.SelectedIndex = 0
+
+            Case UCMap.tipoAward.WAB
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResWab.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResWab.WAB_map)
+
+            Case UCMap.tipoAward.WABP
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResWABP.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResWABP.WABP_map)
+
+            Case UCMap.tipoAward.RAAG
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResRAAG.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResRAAG.RAAG_map)
+
+            Case UCMap.tipoAward.CCA
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResCCA.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResCCA.CCA_map)
+
+            Case UCMap.tipoAward.WAHUC
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResWAHUC.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResWAHUC.WAHUC_map)
+
+            Case UCMap.tipoAward.ROMANIA
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResROMANIA.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResROMANIA.RO_AWD)
+
+            Case UCMap.tipoAward.ATDA
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResTURCHIA.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResTURCHIA.ATDA)
+
+            Case UCMap.tipoAward.OK_COUNTIES_AWARD
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResCzech.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResCzech.OK)
+
+            Case UCMap.tipoAward.SLOVENSKO
+                For i = 0 To nReferenceList.Count - 1
+                    ImageList.Add(My.Resources.ResSLOVENSKO.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                Next
+                Viewer.Image = Me.NewPicture(My.Resources.ResSLOVENSKO.OM)
+        End Select
+
+        ' Fits the map to the panel height, less 0.1. "/" is floating division in Visual Basic, so
+        ' a 236-pixel panel over a 1180-pixel image gives 0.2 - 0.1 = 0.1.
+        nZoom = (Me.PanelMap.Height / Me.Viewer.Image.Height) - 0.1
+        Me.Viewer.CurZoom = nZoom
+
+    End Sub
+#End Region
+
+#Region "tracciamento top"
+    ''' <summary>
+    ''' Each choice starts from a fresh copy of its base map made by NewPicture. Painting from an
+    ''' earlier choice therefore does not remain, and the resource image is never changed. The
+    ''' painters draw on imageWorld, so it must be assigned before they run.
+    ''' </summary>
+    Private Sub CmbMapsLoc_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbmapsloc.SelectedIndexChanged
+        Select Case cmbmapsloc.SelectedIndex
+            Case 0
+                imageWorld = Me.NewPicture(My.Resources.ResFields.planisfero)
+                Me.PaintFieldsWORLD()
+            Case 1
+                imageWorld = Me.NewPicture(My.Resources.ResFields.EuropalargeWWL)
+                Me.PaintFieldsEUROPE()
+            Case 2
+                imageWorld = Me.NewPicture(My.Resources.ResFields.AfricaWWL)
+                Me.PaintFieldsAFRICA()
+            Case 3
+                imageWorld = Me.NewPicture(My.Resources.ResFields.AsiaWWL)
+                Me.PaintFieldsASIA()
+            Case 4
+                imageWorld = Me.NewPicture(My.Resources.ResFields.NordamWWL)
+                Me.PaintFieldsNORDAM()
+            Case 5
+                imageWorld = Me.NewPicture(My.Resources.ResFields.SudamericaWWL)
+                Me.PaintFieldsSUDAM()
+            Case 6
+                imageWorld = Me.NewPicture(My.Resources.ResFields.OceaniaWWL)
+                Me.PaintFieldsOCEANIA()
+            Case 7
+                imageWorld = Me.NewPicture(My.Resources.ResFields.EuropalargeWWL)
+                Me.PaintSquaresEUROPE()
+            Case 8
+                imageWorld = Me.NewPicture(My.Resources.ResFields.AfricaWWL)
+                Me.PaintSquaresAFRICA()
+            Case 9
+                imageWorld = Me.NewPicture(My.Resources.ResFields.AsiaWWL)
+                Me.PaintSquaresASIA()
+            Case 10
+                imageWorld = Me.NewPicture(My.Resources.ResFields.NordamWWL)
+                Me.PaintSquaresNORDAM()
+            Case 11
+                imageWorld = Me.NewPicture(My.Resources.ResFields.SudamericaWWL)
+                Me.PaintSquaresSUDAM()
+            Case 12
+                imageWorld = Me.NewPicture(My.Resources.ResFields.OceaniaWWL)
+                Me.PaintSquaresOCEANIA()
+        End Select
+        ' NewPicture always returns a Bitmap, so this cast holds.
+        Viewer.Image = CType(Me.imageWorld, Bitmap)
+        ' Same fit-to-height as in LoadMaps.
+        nZoom = (Me.PanelMap.Height / Me.Viewer.Image.Height) - 0.1
+        Me.Viewer.CurZoom = nZoom
+    End Sub
+
+#Region "top_field"
+    ''' <summary>
+    ''' 18 by 18 world field grid. Column letters run A to R left to right, and row letters run from
+    ''' R at the top down to A. A cell is green if "&lt;col&gt;&lt;row&gt;cfm" is listed, red if
+    ''' only "&lt;col&gt;&lt;row&gt;ncfm" is, and light gray otherwise. The cfm test comes first, so
+    ''' a field listed both ways shows green.
+    ''' </summary>
+    Private Sub PaintFieldsWORLD()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Byte
+        Dim appointer2 As Byte
+        Dim appointerX As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 18
+        ' For example, a 1800 by 900 image gives cells of 100 by 50 pixels.
+        cellwidth = imageWorld.Width / 18
+        ' Draws 18 lines starting at the left edge. The 19th boundary is the image's right border,
+        ' so it is not drawn.
+        For number = 1 To 18
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 18
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+
+        ' Labels sit a third of a cell in from each cell's top-left corner: with 100-pixel cells,
+        ' x is 33.3, 133.3 and so on. CType to Integer rounds these to whole pixels.
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        ' Character code of "R", the top row letter. It drops by one per row and ends at 65, "A",
+        ' after 18 rows.
+        appointer = 82
+        cfm = ""
+        ncfm = ""
+
+        For appointerX = 1 To 18
+            For appointer2 = 1 To 18
+                ' Chr(64 + 1) is "A", so columns run A to R.
+                cfm = Chr(64 + appointer2) & Chr(appointer) & "cfm"
+                ncfm = Chr(64 + appointer2) & Chr(appointer) & "ncfm"
+                If nReferenceList.Contains(cfm) Then
+                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 14, FontStyle.Bold), _
+                     Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
+                ElseIf nReferenceList.Contains(ncfm) Then
+                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 14, FontStyle.Bold), _
+                     Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
+                Else
+                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 14, FontStyle.Bold), _
+                     Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                End If
+                posx = posx + cellwidth
+            Next
+            appointer -= CByte(1)
+            posy += cellheight
+            ' Back to the first column's label inset for the next row.
+            posx = cellwidth / 3
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Europe field map: 5 columns, H to L (Chr(72) to Chr(76)), and 6 rows from R down to M. It
+    ''' uses the same colour rule and cfm-first order as the world map, with larger labels.
+    ''' </summary>
+    Private Sub PaintFieldsEUROPE()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Byte
+        Dim appointer2 As Byte
+        Dim appointerX As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 6
+        cellwidth = imageWorld.Width / 5
+        For number = 1 To 5
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 6
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        ' Top row letter R. After 6 rows the last one drawn is M.
+        appointer = 82
+        cfm = ""
+        ncfm = ""
+
+        For appointerX = 1 To 6
+            For appointer2 = 1 To 5
+                cfm = Chr(71 + appointer2) & Chr(appointer) & "cfm"
+                ncfm = Chr(71 + appointer2) & Chr(appointer) & "ncfm"
+                If nReferenceList.Contains(cfm) Then
+                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 22, FontStyle.Bold), _
+                     Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
+                ElseIf nReferenceList.Contains(ncfm) Then
+                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 22, FontStyle.Bold), _
+                     Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
+                Else
+                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 22, FontStyle.Bold), _
+                     Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                End If
+                posx = posx + cellwidth
+            Next
+            appointer -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Africa field map: 6 columns, H to M, and 11 rows from M at the top down to C.
+    ''' </summary>
+    Private Sub PaintFieldsAFRICA()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Byte
+        Dim appointer2 As Byte
+        Dim appointerX As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 11
+        cellwidth = imageWorld.Width / 6
+        For number = 1 To 6
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 11
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        ' Character code of "M". The 11 rows end at 67, "C".
+        appointer = 77
+        cfm = ""
+        ncfm = ""
+
+        For appointerX = 1 To 11
+            For appointer2 = 1 To 6
+                cfm = Chr(71 + appointer2) & Chr(appointer) & "cfm"
+                ncfm = Chr(71 + appointer2) & Chr(appointer) & "ncfm"
+                If nReferenceList.Contains(cfm) Then
+                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                     Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
+                ElseIf nReferenceList.Contains(ncfm) Then
+                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                     Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
+                Else
+                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                     Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                End If
+                posx = posx + cellwidth
+            Next
+            appointer -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Asia field map: 8 columns, K to R (Chr(75) to Chr(82)), and 9 rows from R down to J.
+    ''' </summary>
+    Private Sub PaintFieldsASIA()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Byte
+        Dim appointer2 As Byte
+        Dim appointerX As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 9
+        cellwidth = imageWorld.Width / 8
+        For number = 1 To 8
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 9
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        appointer = 82
+        cfm = ""
+        ncfm = ""
+
+        For appointerX = 1 To 9
+            For appointer2 = 1 To 8
+                cfm = Chr(74 + appointer2) & Chr(appointer) & "cfm"
+                ncfm = Chr(74 + appointer2) & Chr(appointer) & "ncfm"
+                If nReferenceList.Contains(cfm) Then
+                    g.DrawString(Chr(74 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
+                ElseIf nReferenceList.Contains(ncfm) Then
+                    g.DrawString(Chr(74 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
+                Else
+                    g.DrawString(Chr(74 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                End If
+                posx = posx + cellwidth
+            Next
+            appointer -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' North America field map: 8 columns, A to H, and 9 rows from R down to J.
+    ''' </summary>
+    Private Sub PaintFieldsNORDAM()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Byte
+        Dim appointer2 As Byte
+        Dim appointerX As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 9
+        cellwidth = imageWorld.Width / 8
+        For number = 1 To 8
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 9
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        appointer = 82
+        cfm = ""
+        ncfm = ""
+
+        For appointerX = 1 To 9
+            For appointer2 = 1 To 8
+                cfm = Chr(64 + appointer2) & Chr(appointer) & "cfm"
+                ncfm = Chr(64 + appointer2) & Chr(appointer) & "ncfm"
+                If nReferenceList.Contains(cfm) Then
+                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                     Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
+                ElseIf nReferenceList.Contains(ncfm) Then
+                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                     Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
+                Else
+                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                     Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                End If
+                posx = posx + cellwidth
+            Next
+            appointer -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' South America field map: 4 columns, E to H (Chr(69) to Chr(72)), and 9 rows from K down to
+    ''' C.
+    ''' </summary>
+    Private Sub PaintFieldsSUDAM()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Byte
+        Dim appointer2 As Byte
+        Dim appointerX As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 9
+        cellwidth = imageWorld.Width / 4
+        For number = 1 To 4
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 9
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        ' Character code of "K".
+        appointer = 75
+        cfm = ""
+        ncfm = ""
+
+        For appointerX = 1 To 9
+            For appointer2 = 1 To 4
+                cfm = Chr(68 + appointer2) & Chr(appointer) & "cfm"
+                ncfm = Chr(68 + appointer2) & Chr(appointer) & "ncfm"
+                If nReferenceList.Contains(cfm) Then
+                    g.DrawString(Chr(68 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
+                ElseIf nReferenceList.Contains(ncfm) Then
+                    g.DrawString(Chr(68 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
+                Else
+                    g.DrawString(Chr(68 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                End If
+                posx = posx + cellwidth
+            Next
+            appointer -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Oceania field map. Its 9 columns run across from R to A, so it is drawn in two blocks: N to
+    ''' R on the left, then A to D on the right. Both blocks cover 12 rows from N down to C.
+    ''' </summary>
+    Private Sub PaintFieldsOCEANIA()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointerz As Byte
+        Dim appointer As Byte
+        Dim appointerX As Byte
+        Dim appointerY As Integer
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 12
+        cellwidth = imageWorld.Width / 9
+        For number = 1 To 9
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 12
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        ' Row letter N. Each block restarts it here.
+        appointer = 78
+        cfm = ""
+        ncfm = ""
+        appointerY = 0
+        For appointerz = 1 To 12
+            For appointerX = 1 To 5 'colonne 
+                cfm = Chr(77 + appointerX) & Chr(appointer) & "cfm"
+                ncfm = Chr(77 + appointerX) & Chr(appointer) & "ncfm"
+                If nReferenceList.Contains(cfm) Then
+                    g.DrawString(Chr(77 + appointerX) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
+                ElseIf nReferenceList.Contains(ncfm) Then
+                    g.DrawString(Chr(77 + appointerX) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
+                Else
+                    g.DrawString(Chr(77 + appointerX) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                End If
+                posx = posx + cellwidth
+                ' After the fifth column this holds the x of a sixth label position, cellwidth / 3
+                ' + 5 * cellwidth, which is 533 for a 900-pixel width. The A to D block starts
+                ' there, so both blocks keep the same inset.
+                appointerY = CType(posx, Integer)
+            Next
+            appointer -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+        ' Restarts the rows and y for the second block. That block relies on appointerY as set by
+        ' the first loop, so the order of the two loops matters.
+        appointer = 78
+        posy = cellheight / 3
+        posx = CType(appointerY, Single)
+
+        For appointerX = 1 To 12
+            For appointerz = 1 To 4
+                ' AscW("A") - 1 + 1 is 65, "A", so this block runs A to D.
+                cfm = Chr(AscW("A") - 1 + appointerz) & Chr(appointer) & "cfm"
+                ncfm = Chr(AscW("A") - 1 + appointerz) & Chr(appointer) & "ncfm"
+                If nReferenceList.Contains(cfm) Then
+                    g.DrawString(Chr(AscW("A") - 1 + appointerz) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
+                ElseIf nReferenceList.Contains(ncfm) Then
+                    g.DrawString(Chr(AscW("A") - 1 + appointerz) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
+                Else
+                    g.DrawString(Chr(AscW("A") - 1 + appointerz) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                     Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                End If
+                posx = posx + cellwidth
+
+            Next
+            appointer -= CByte(1)
+            posy += cellheight
+            posx = CType(appointerY, Single)
+        Next
+
+    End Sub
+#End Region
+
+#Region "tracciamento square"
+    ''' <summary>
+    ''' Europe square map, drawn in this order: a light gray line for every square, then black field
+    ''' boundaries over them, then the fills, then the field labels on top so fills never hide them.
+    ''' A square is filled lime when its "cfm" key is listed and red when only its "ncfm" key is;
+    ''' otherwise it is left unchanged.
+    ''' </summary>
+    Private Sub PaintSquaresEUROPE()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Short
+        Dim appointer2 As Byte
+        Dim appointerX As Short
+        Dim appointerz As Byte
+        Dim referencefm As String = ""
+
+        Dim number3 As Byte
+        Dim cifra1 As Short
+        Dim cifra2 As Short
+        Dim cifra3 As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 60
+        ' Ten squares per field each way: 5 fields give 50 columns and 6 fields give 60 rows.
+        cellwidth = imageWorld.Width / 50
+        For number = 1 To 100
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 60
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = 0
+        posy = 0
+        ' Pens.Black is a shared system pen, so it must not be changed or disposed here.
+        p = Pens.Black
+        'draw vertical lines (column)
+        cellheight = imageWorld.Height / 6
+        cellwidth = imageWorld.Width / 5
+        For number = 1 To 5
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizzontal lines (rows)
+        For number2 = 1 To 6
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+
+        ' Back to square size for the fill pass.
+        cellheight = imageWorld.Height / 60
+        cellwidth = imageWorld.Width / 50
+        posx = 0
+        posy = 0
+        ' Field row letter. It starts at R at the top and drops by one per field row.
+        appointerX = 82
+        ' Field column letter, starting at H. It is reset at the start of each field row.
+        appointer = 72
+        cifra1 = 0
+        cifra2 = 0
+        referencefm = ""
+        cfm = ""
+        ncfm = ""
+
+        For number = 0 To 5
+            appointer = 72
+            For number2 = 0 To 4
+                cifra1 = 0
+                cifra2 = 9
+                ' Each field's origin is computed from the image size rather than accumulated, so
+                ' rounding in cellwidth does not drift from field to field.
+                posx = CType((imageWorld.Width / 5) * number2, Single)
+                posy = CType((imageWorld.Height / 6) * number, Single)
+                For cifra3 = 1 To 10
+                    For number3 = 1 To 10
+                        ' Square number = cifra1 + cifra2. cifra1 is ten times the column (0 to
+                        ' 90), and cifra2 counts down from 9 row by row. So the first digit is the
+                        ' column from the left and the second is the row from the bottom. The
+                        ' top-left square is 09, the square in column 3 and row 2 from the top is
+                        ' 30 + 7 = 37, and the bottom-right square is 90.
+                        referencefm = CStr(cifra1 + cifra2)
+                        ' Pads single digits so every key has two digits; 9 becomes 09.
+                        If referencefm.Length < 2 Then
+                            referencefm = "0" & referencefm
+                        End If
+                        ' Key layout is field column letter, field row letter, two digits, then
+                        ' "cfm", for example "JN37cfm".
+                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
+                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        If nReferenceList.Contains(cfm) Then
+                            g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
+                        ElseIf nReferenceList.Contains(ncfm) Then
+                            g.FillRectangle(Brushes.Red, posx, posy, cellwidth, cellheight)
+                        Else
+                            ' A transparent brush leaves the base map's pixels unchanged, so
+                            ' unlisted squares show the map.
+                            g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
+                        End If
+                        cifra1 += CType(10, Short)
+                        posx += cellwidth
+                    Next
+                    posx = CType((imageWorld.Width / 5) * number2, Single)
+                    posy += cellheight
+                    cifra1 = 0
+                    cifra2 = (cifra2 - 1)
+                Next
+                appointer += CByte(1)
+            Next
+            appointerX -= CByte(1)
+        Next
+
+        ' Labels go back to the field grid. They are all light gray because the fills show the
+        ' status.
+        cellheight = imageWorld.Height / 6
+        cellwidth = imageWorld.Width / 5
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        appointerX = 82
+        For appointerz = 1 To 6
+            For appointer2 = 1 To 5
+                g.DrawString(Chr(71 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+                 Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                posx += cellwidth
+            Next
+            appointerX -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+
+    End Sub
+    ''' <summary>
+    ''' Africa square map: 6 by 11 fields of 10 by 10 squares, columns starting at H and rows
+    ''' starting at M at the top. Same drawing order and key format as Europe.
+    ''' </summary>
+    Private Sub PaintSquaresAFRICA()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Short
+        Dim appointer2 As Byte
+        Dim appointerX As Short
+        Dim appointerz As Byte
+        Dim referencefm As String = ""
+
+        Dim number3 As Byte
+        Dim cifra1 As Short
+        Dim cifra2 As Short
+        Dim cifra3 As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 110
+        cellwidth = imageWorld.Width / 60
+        For number = 1 To 60
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 110
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = 0
+        posy = 0
+        p = Pens.Black
+        'draw vertical lines (column)
+        cellheight = imageWorld.Height / 11
+        cellwidth = imageWorld.Width / 6
+        For number = 1 To 6
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizzontal lines (rows)
+        For number2 = 1 To 11
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+
+        cellheight = imageWorld.Height / 110
+        cellwidth = imageWorld.Width / 60
+        posx = 0
+        posy = 0
+        appointerX = 77
+        appointer = 72
+        cifra1 = 0
+        cifra2 = 0
+        referencefm = ""
+        cfm = ""
+        ncfm = ""
+
+        For number = 0 To 10
+            appointer = 72
+            For number2 = 0 To 5
+                cifra1 = 0
+                cifra2 = 9
+                posx = CType((imageWorld.Width / 6) * number2, Single)
+                posy = CType((imageWorld.Height / 11) * number, Single)
+                For cifra3 = 1 To 10
+                    For number3 = 1 To 10
+                        referencefm = CStr(cifra1 + cifra2)
+                        If referencefm.Length < 2 Then
+                            referencefm = "0" & referencefm
+                        End If
+                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
+                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        If nReferenceList.Contains(cfm) Then
+                            g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
+                        ElseIf nReferenceList.Contains(ncfm) Then
+                            g.FillRectangle(Brushes.Red, posx, posy, cellwidth, cellheight)
+                        Else
+                            g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
+                        End If
+                        cifra1 += CType(10, Short)
+                        posx += cellwidth
+                    Next
+                    posx = CType((imageWorld.Width / 6) * number2, Single)
+                    posy += cellheight
+                    cifra1 = 0
+                    cifra2 = (cifra2 - 1)
+                Next
+                appointer += CByte(1)
+            Next
+            appointerX -= CByte(1)
+        Next
+
+        cellheight = imageWorld.Height / 11
+        cellwidth = imageWorld.Width / 6
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        appointerX = 77
+        For appointerz = 1 To 11
+            For appointer2 = 1 To 6
+                g.DrawString(Chr(71 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+                 Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                posx += cellwidth
+            Next
+            appointerX -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+
+    End Sub
+    ''' <summary>
+    ''' Asia square map: 8 by 9 fields, columns starting at K and rows starting at R. Same drawing
+    ''' order and key format as Europe.
+    ''' </summary>
+    Private Sub PaintSquaresASIA()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Short
+        Dim appointer2 As Byte
+        Dim appointerX As Short
+        Dim appointerz As Byte
+        Dim referencefm As String = ""
+
+        Dim number3 As Byte
+        Dim cifra1 As Short
+        Dim cifra2 As Short
+        Dim cifra3 As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 90
+        cellwidth = imageWorld.Width / 80
+        For number = 1 To 80
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 90
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = 0
+        posy = 0
+        p = Pens.Black
+        'draw vertical lines (column)
+        cellheight = imageWorld.Height / 9
+        cellwidth = imageWorld.Width / 8
+        For number = 1 To 8
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizzontal lines (rows)
+        For number2 = 1 To 9
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+
+        cellheight = imageWorld.Height / 90
+        cellwidth = imageWorld.Width / 80
+        posx = 0
+        posy = 0
+        appointerX = 82
+        appointer = 75
+        cifra1 = 0
+        cifra2 = 0
+        referencefm = ""
+        cfm = ""
+        ncfm = ""
+
+        For number = 0 To 8
+            appointer = 75
+            For number2 = 0 To 7
+                cifra1 = 0
+                cifra2 = 9
+                posx = CType((imageWorld.Width / 8) * number2, Single)
+                posy = CType((imageWorld.Height / 9) * number, Single)
+                For cifra3 = 1 To 10
+                    For number3 = 1 To 10
+                        referencefm = CStr(cifra1 + cifra2)
+                        If referencefm.Length < 2 Then
+                            referencefm = "0" & referencefm
+                        End If
+                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
+                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        If nReferenceList.Contains(cfm) Then
+                            g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
+                        ElseIf nReferenceList.Contains(ncfm) Then
+                            g.FillRectangle(Brushes.Red, posx, posy, cellwidth, cellheight)
+                        Else
+                            g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
+                        End If
+                        cifra1 += CType(10, Short)
+                        posx += cellwidth
+                    Next
+                    posx = CType((imageWorld.Width / 8) * number2, Single)
+                    posy += cellheight
+                    cifra1 = 0
+                    cifra2 = (cifra2 - 1)
+                Next
+                appointer += CByte(1)
+            Next
+            appointerX -= CByte(1)
+        Next
+
+        cellheight = imageWorld.Height / 9
+        cellwidth = imageWorld.Width / 8
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        appointerX = 82
+        For appointerz = 1 To 9
+            For appointer2 = 1 To 8
+                g.DrawString(Chr(74 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+                 Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                posx += cellwidth
+            Next
+            appointerX -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+
+    End Sub
+    ''' <summary>
+    ''' North America square map: 8 by 9 fields, columns starting at A and rows starting at R. Same
+    ''' drawing order and key format as Europe.
+    ''' </summary>
+    Private Sub PaintSquaresNORDAM()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Short
+        Dim appointer2 As Byte
+        Dim appointerX As Short
+        Dim appointerz As Byte
+        Dim referencefm As String = ""
+
+        Dim number3 As Byte
+        Dim cifra1 As Short
+        Dim cifra2 As Short
+        Dim cifra3 As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 90
+        cellwidth = imageWorld.Width / 80
+        For number = 1 To 80
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 90
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = 0
+        posy = 0
+        p = Pens.Black
+        'draw vertical lines (column)
+        cellheight = imageWorld.Height / 9
+        cellwidth = imageWorld.Width / 8
+        For number = 1 To 8
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizzontal lines (rows)
+        For number2 = 1 To 9
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+
+        cellheight = imageWorld.Height / 90
+        cellwidth = imageWorld.Width / 80
+        posx = 0
+        posy = 0
+        appointerX = 82
+        appointer = 65
+        cifra1 = 0
+        cifra2 = 0
+        referencefm = ""
+        cfm = ""
+        ncfm = ""
+
+        For number = 0 To 8
+            appointer = 65
+            For number2 = 0 To 7
+                cifra1 = 0
+                cifra2 = 9
+                posx = CType((imageWorld.Width / 8) * number2, Single)
+                posy = CType((imageWorld.Height / 9) * number, Single)
+                For cifra3 = 1 To 10
+                    For number3 = 1 To 10
+                        referencefm = CStr(cifra1 + cifra2)
+                        If referencefm.Length < 2 Then
+                            referencefm = "0" & referencefm
+                        End If
+                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
+                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        If nReferenceList.Contains(cfm) Then
+                            g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
+                        ElseIf nReferenceList.Contains(ncfm) Then
+                            g.FillRectangle(Brushes.Red, posx, posy, cellwidth, cellheight)
+                        Else
+                            g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
+                        End If
+                        cifra1 += CType(10, Short)
+                        posx += cellwidth
+                    Next
+                    posx = CType((imageWorld.Width / 8) * number2, Single)
+                    posy += cellheight
+                    cifra1 = 0
+                    cifra2 = (cifra2 - 1)
+                Next
+                appointer += CByte(1)
+            Next
+            appointerX -= CByte(1)
+        Next
+
+        cellheight = imageWorld.Height / 9
+        cellwidth = imageWorld.Width / 8
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        appointerX = 82
+        For appointerz = 1 To 9
+            For appointer2 = 1 To 8
+                g.DrawString(Chr(AscW("A") - 1 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+                 Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                posx += cellwidth
+            Next
+            appointerX -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+
+    End Sub
+    ''' <summary>
+    ''' South America square map: 4 by 9 fields, columns starting at E and rows starting at K. Same
+    ''' drawing order and key format as Europe.
+    ''' </summary>
+    Private Sub PaintSquaresSUDAM()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Short
+        Dim appointer2 As Byte
+        Dim appointerX As Short
+        Dim appointerz As Byte
+        Dim referencefm As String = ""
+
+        Dim number3 As Byte
+        Dim cifra1 As Short
+        Dim cifra2 As Short
+        Dim cifra3 As Byte
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 90
+        cellwidth = imageWorld.Width / 40
+        For number = 1 To 40
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 90
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = 0
+        posy = 0
+        p = Pens.Black
+        'draw vertical lines (column)
+        cellheight = imageWorld.Height / 9
+        cellwidth = imageWorld.Width / 4
+        For number = 1 To 4
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizzontal lines (rows)
+        For number2 = 1 To 9
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+
+        cellheight = imageWorld.Height / 90
+        cellwidth = imageWorld.Width / 40
+        posx = 0
+        posy = 0
+        appointerX = 75
+        appointer = 69
+        cifra1 = 0
+        cifra2 = 0
+        referencefm = ""
+        cfm = ""
+        ncfm = ""
+
+        For number = 0 To 8
+            appointer = 69
+            For number2 = 0 To 3
+                cifra1 = 0
+                cifra2 = 9
+                posx = CType((imageWorld.Width / 4) * number2, Single)
+                posy = CType((imageWorld.Height / 9) * number, Single)
+                For cifra3 = 1 To 10
+                    For number3 = 1 To 10
+                        referencefm = CStr(cifra1 + cifra2)
+                        If referencefm.Length < 2 Then
+                            referencefm = "0" & referencefm
+                        End If
+                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
+                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        If nReferenceList.Contains(cfm) Then
+                            g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
+                        ElseIf nReferenceList.Contains(ncfm) Then
+                            g.FillRectangle(Brushes.Red, posx, posy, cellwidth, cellheight)
+                        Else
+                            g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
+                        End If
+                        cifra1 += CType(10, Short)
+                        posx += cellwidth
+                    Next
+                    posx = CType((imageWorld.Width / 4) * number2, Single)
+                    posy += cellheight
+                    cifra1 = 0
+                    cifra2 = (cifra2 - 1)
+                Next
+                appointer += CByte(1)
+            Next
+            appointerX -= CByte(1)
+        Next
+
+        cellheight = imageWorld.Height / 9
+        cellwidth = imageWorld.Width / 4
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        appointerX = 75
+        For appointerz = 1 To 9
+            For appointer2 = 1 To 4
+                g.DrawString(Chr(68 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+                 Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                posx += cellwidth
+            Next
+            appointerX -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+
+    End Sub
+    ''' <summary>
+    ''' Oceania square map. Like the Oceania field map it is drawn in two blocks, field columns N to
+    ''' R and then A to D, over 12 field rows from N down. Both blocks use the same square size and
+    ''' key format as Europe.
+    ''' </summary>
+    Private Sub PaintSquaresOCEANIA()
+        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim cfm As String
+        Dim ncfm As String
+        Dim p As Pen
+        Dim number As Byte
+        Dim number2 As Byte
+        Dim cellwidth As Single = 0
+        Dim cellheight As Single = 0
+        Dim posx As Single = 0
+        Dim posy As Single = 0
+        Dim maxwidth As Single
+        Dim maxheight As Single
+        Dim appointer As Short
+        Dim appointer2 As Byte
+        Dim appointerX As Short
+        Dim appointerz As Byte
+        Dim referencefm As String = ""
+
+        Dim number3 As Byte
+        Dim cifra1 As Short
+        Dim cifra2 As Short
+        Dim cifra3 As Byte
+
+        Dim cifra4 As Short
+
+        cellheight = 0
+        cellwidth = 0
+        maxwidth = imageWorld.Width
+        maxheight = imageWorld.Height
+        p = New Pen(Color.LightGray)
+
+        'draw vertical lines (columns)
+        cellheight = imageWorld.Height / 120
+        cellwidth = imageWorld.Width / 90
+        For number = 1 To 90
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizontal lines (rows)
+        posx = 0
+        For number2 = 1 To 120
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+        posx = 0
+        posy = 0
+        p = Pens.Black
+        'draw vertical lines (column)
+        cellheight = imageWorld.Height / 12
+        cellwidth = imageWorld.Width / 9
+        For number = 1 To 9
+            g.DrawLine(p, posx, 0, posx, maxheight)
+            posx += cellwidth
+        Next
+        'draw horizzontal lines (rows)
+        For number2 = 1 To 12
+            g.DrawLine(p, 0, posy, maxwidth, posy)
+            posy += cellheight
+        Next
+
+        cellheight = imageWorld.Height / 120
+        cellwidth = imageWorld.Width / 90
+        posx = 0
+        posy = 0
+        appointerX = 78
+        appointer = 78
+        cifra1 = 0
+        cifra2 = 0
+        cifra4 = 0
+        referencefm = ""
+        cfm = ""
+        ncfm = ""
+
+        For number = 0 To 11
+            appointer = 78
+            For number2 = 0 To 4
+                cifra1 = 0
+                cifra2 = 9
+                posx = CType((imageWorld.Width / 9) * number2, Single)
+                posy = CType((imageWorld.Height / 12) * number, Single)
+                For cifra3 = 1 To 10
+                    For number3 = 1 To 10
+                        referencefm = CStr(cifra1 + cifra2)
+                        If referencefm.Length < 2 Then
+                            referencefm = "0" & referencefm
+                        End If
+                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
+                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        If nReferenceList.Contains(cfm) Then
+                            g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
+                        ElseIf nReferenceList.Contains(ncfm) Then
+                            g.FillRectangle(Brushes.Red, posx, posy, cellwidth, cellheight)
+                        Else
+                            g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
+                        End If
+                        cifra1 += CType(10, Short)
+                        posx += cellwidth
+                        ' After the last field of a row this is the right edge of column R, 5 *
+                        ' Width / 9 rounded to a Short, which is 500 for a 900-pixel width. The A
+                        ' to D block is laid out from it.
+                        cifra4 = CType(posx, Short)
+                    Next
+                    posx = CType((imageWorld.Width / 9) * number2, Single)
+                    posy += cellheight
+                    cifra1 = 0
+                    cifra2 = (cifra2 - 1)
+                Next
+                appointer += CByte(1)
+            Next
+            appointerX -= CByte(1)
+        Next
+
+        ' The A to D block must run here, before the label loop below overwrites cifra4.
+        appointerX = 78
+        For number = 0 To 11
+            appointer = 65
+            posx = cifra4
+            For number2 = 0 To 3
+                cifra1 = 0
+                cifra2 = 9
+                ' Field origin for the second block: 500, 600, 700 and 800 for a 900-pixel width.
+                posx = CType(cifra4 + (imageWorld.Width / 9) * number2, Single)
+                posy = CType((imageWorld.Height / 12) * number, Single)
+                For cifra3 = 1 To 10
+                    For number3 = 1 To 10
+                        referencefm = CStr(cifra1 + cifra2)
+                        If referencefm.Length < 2 Then
+                            referencefm = "0" & referencefm
+                        End If
+                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
+                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        If nReferenceList.Contains(cfm) Then
+                            g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
+                        ElseIf nReferenceList.Contains(ncfm) Then
+                            g.FillRectangle(Brushes.Red, posx, posy, cellwidth, cellheight)
+                        Else
+                            g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
+                        End If
+                        cifra1 += CType(10, Short)
+                        posx += cellwidth
+                    Next
+                    posx = CType(cifra4 + (imageWorld.Width / 9) * number2, Single)
+                    posy += cellheight
+                    cifra1 = 0
+                    cifra2 = (cifra2 - 1)
+                Next
+                appointer += CByte(1)
+            Next
+            appointerX -= CByte(1)
+        Next
+
+        cellheight = imageWorld.Height / 12
+        cellwidth = imageWorld.Width / 9
+        posx = cellwidth / 3
+        posy = cellheight / 3
+        appointerX = 78
+
+        For appointerz = 1 To 12
+            For appointer2 = 1 To 5
+                g.DrawString(Chr(77 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+                 Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                posx += cellwidth
+                ' cifra4 is reused as the label offset. After five labels it is cellwidth / 3 + 5
+                ' * cellwidth, 533 for a 900-pixel width, so the A to D labels keep the first
+                ' block's inset.
+                cifra4 = CType(posx, Short)
+            Next
+            appointerX -= CByte(1)
+            posy += cellheight
+            posx = cellwidth / 3
+        Next
+
+        posy = cellheight / 3
+        posx = CType(cifra4, Single)
+        appointerX = 78
+
+        For appointerz = 1 To 12
+            For appointer2 = 1 To 4
+                g.DrawString(Chr(AscW("A") - 1 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+                 Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
+                posx += cellwidth
+            Next
+            appointerX -= CByte(1)
+            posy += cellheight
+            posx = CType(cifra4, Single)
+        Next
+
+
+    End Sub
+
+#End Region
+
+#End Region
+
+End Class

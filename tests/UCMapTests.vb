@@ -47,6 +47,11 @@ Public Class UCMapTests
                      Combo(map).Items.Cast(Of String)().ToArray())
 
         Assert.False(Combo(New UCMap(UCMap.tipoAward.WAJA)).Available)
+
+        ' An award type without a Case in LoadMaps builds no map, and has none to fit.
+        Dim dxcc As New UCMap(UCMap.tipoAward.DXCC_MIXED)
+        dxcc.LoadMaps(New ArrayList({"I"}))
+        Assert.Null(dxcc.Viewer.Image)
     End Sub
 
     <Theory>
@@ -87,6 +92,10 @@ Public Class UCMapTests
         Assert.Equal(0, CountInCell(world, 18, 18, AscW("K") - 65, AscW("R") - AscW("O"), Color.Green))
         Assert.True(CountInCell(world, 18, 18, 0, 17, Color.LightGray) > 0)
         Assert.Equal(0, CountInCell(world, 18, 18, 0, 17, Color.Red) + CountInCell(world, 18, 18, 0, 17, Color.Green))
+
+        ' A second LoadMaps, with the combo still on the world map, paints the new list.
+        map.LoadMaps(New ArrayList({"JNcfm", "KOncfm", "AAcfm"}))
+        Assert.True(CountInCell(CType(map.Viewer.Image, Bitmap), 18, 18, 0, 17, Color.Green) > 0)
 
         ' Europe grid: 5 by 6, columns H to L, rows R to M.
         Combo(map).SelectedIndex = 1

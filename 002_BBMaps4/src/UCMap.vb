@@ -143,7 +143,7 @@ Public Class UCMap
         Viewer = New netPicview(Me.PanelMap, Nothing)
         Viewer.MinZoom = 0.1
         Viewer.MaxZoom = 10
-        nZoom = Viewer.CurZoom * 100
+        nZoom = Viewer.CurZoom
         ImageList = New List(Of Image)
 
         ' The combo item order is the contract with CmbMapsLoc_SelectedIndexChanged: indexes 0 to
@@ -197,10 +197,12 @@ Public Class UCMap
     ''' <summary>
     ''' Copies the base map into a new Bitmap and draws every ImageList overlay on the copy. Each
     ''' overlay goes at the origin at its own pixel size, so overlays must match the base image in
-    ''' size and alignment. The base image itself is not drawn on.
+    ''' size and alignment. The base image itself is not drawn on; it is a fresh resource copy,
+    ''' released once copied.
     ''' </summary>
     Private Function NewPicture(ByVal BaseMap As Image) As Bitmap
         Dim ritorno As New Bitmap(BaseMap)
+        BaseMap.Dispose()
         Dim gd As Graphics = Graphics.FromImage(ritorno)
         For Each f As Image In ImageList
             Try
@@ -213,6 +215,7 @@ Public Class UCMap
 
             End Try
         Next
+        gd.Dispose()
         Return ritorno
     End Function
 
@@ -221,6 +224,8 @@ Public Class UCMap
     ''' Saves Viewer.Image, the bitmap last composed by LoadMaps or the combo handler.
     ''' </summary>
     Private Sub BtnPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnsave.Click
+        ' No map has been built, for an award type without a Case in LoadMaps or before LoadMaps.
+        If Me.Viewer.Image Is Nothing Then Exit Sub
         Dim SFD As New SaveFileDialog()
         SFD.Filter = "Image files (*.gif)|*.gif"
         SFD.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
@@ -246,8 +251,13 @@ Public Class UCMap
     ''' </summary>
     Public Sub LoadMaps(ByVal ReferenceList As ArrayList)
         Dim i As Int16 = 0
+        Dim oldImage As Image = Viewer.Image
         ' Cleared first so overlays from an earlier call never carry over. For TOP_FIELDS_SQUARES
-        ' it stays empty, so the grid maps get no overlays.
+        ' it stays empty, so the grid maps get no overlays. The overlays were drawn into the last
+        ' map already, so they are released here.
+        For Each f As Image In ImageList
+            If f IsNot Nothing Then f.Dispose()
+        Next
         ImageList.Clear()
         ' Must be stored before the Select, because the TOP_FIELDS_SQUARES case triggers the
         ' painters and they read this field.
@@ -288,8 +298,13 @@ Public Class UCMap
 
             Case UCMap.tipoAward.TOP_FIELDS_SQUARES
                 ' Setting the index raises CmbMapsLoc_SelectedIndexChanged, which builds and shows
-                ' the world fields map.
-                Me.cmbmapsloc.SelectedIndex = 0
+                ' the world fields map. When the combo already shows it no event fires, so the
+                ' handler is called directly to paint the new references.
+                If Me.cmbmapsloc.SelectedIndex = 0 Then
+                    CmbMapsLoc_SelectedIndexChanged(Me.cmbmapsloc, EventArgs.Empty)
+                Else
+                    Me.cmbmapsloc.SelectedIndex = 0
+                End If
 
             Case UCMap.tipoAward.WAB
                 For i = 0 To nReferenceList.Count - 1
@@ -345,9 +360,12 @@ Public Class UCMap
                 Next
                 Viewer.Image = Me.NewPicture(My.Resources.ResSLOVENSKO.OM)
         End Select
+        If oldImage IsNot Nothing AndAlso oldImage IsNot Viewer.Image Then oldImage.Dispose()
 
         ' Fits the map to the panel height, less 0.1. "/" is floating division in Visual Basic, so
-        ' a 236-pixel panel over a 1180-pixel image gives 0.2 - 0.1 = 0.1.
+        ' a 236-pixel panel over a 1180-pixel image gives 0.2 - 0.1 = 0.1. An award type without a
+        ' Case builds no map, so there is nothing to fit.
+        If Me.Viewer.Image Is Nothing Then Exit Sub
         nZoom = (Me.PanelMap.Height / Me.Viewer.Image.Height) - 0.1
         Me.Viewer.CurZoom = nZoom
 
@@ -403,7 +421,9 @@ Public Class UCMap
                 Me.PaintSquaresOCEANIA()
         End Select
         ' NewPicture always returns a Bitmap, so this cast holds.
+        Dim oldImage As Image = Viewer.Image
         Viewer.Image = CType(Me.imageWorld, Bitmap)
+        If oldImage IsNot Nothing AndAlso oldImage IsNot Viewer.Image Then oldImage.Dispose()
         ' Same fit-to-height as in LoadMaps.
         nZoom = (Me.PanelMap.Height / Me.Viewer.Image.Height) - 0.1
         Me.Viewer.CurZoom = nZoom
@@ -488,6 +508,8 @@ Public Class UCMap
             ' Back to the first column's label inset for the next row.
             posx = cellwidth / 3
         Next
+        p.Dispose()
+        g.Dispose()
     End Sub
 
     ''' <summary>
@@ -557,6 +579,8 @@ Public Class UCMap
             posy += cellheight
             posx = cellwidth / 3
         Next
+        p.Dispose()
+        g.Dispose()
     End Sub
 
     ''' <summary>
@@ -625,6 +649,8 @@ Public Class UCMap
             posy += cellheight
             posx = cellwidth / 3
         Next
+        p.Dispose()
+        g.Dispose()
     End Sub
 
     ''' <summary>
@@ -691,6 +717,8 @@ Public Class UCMap
             posy += cellheight
             posx = cellwidth / 3
         Next
+        p.Dispose()
+        g.Dispose()
     End Sub
 
     ''' <summary>
@@ -758,6 +786,8 @@ Public Class UCMap
             posy += cellheight
             posx = cellwidth / 3
         Next
+        p.Dispose()
+        g.Dispose()
     End Sub
 
     ''' <summary>
@@ -827,6 +857,8 @@ Public Class UCMap
             posy += cellheight
             posx = cellwidth / 3
         Next
+        p.Dispose()
+        g.Dispose()
     End Sub
 
     ''' <summary>
@@ -930,6 +962,8 @@ Public Class UCMap
             posx = CType(appointerY, Single)
         Next
 
+        p.Dispose()
+        g.Dispose()
     End Sub
 #End Region
 
@@ -986,6 +1020,7 @@ Public Class UCMap
         Next
         posx = 0
         posy = 0
+        p.Dispose()
         ' Pens.Black is a shared system pen, so it must not be changed or disposed here.
         p = Pens.Black
         'draw vertical lines (column)
@@ -1081,6 +1116,7 @@ Public Class UCMap
             posx = cellwidth / 3
         Next
 
+        g.Dispose()
     End Sub
     ''' <summary>
     ''' Africa square map: 6 by 11 fields of 10 by 10 squares, columns starting at H and rows
@@ -1131,6 +1167,7 @@ Public Class UCMap
         Next
         posx = 0
         posy = 0
+        p.Dispose()
         p = Pens.Black
         'draw vertical lines (column)
         cellheight = imageWorld.Height / 11
@@ -1208,6 +1245,7 @@ Public Class UCMap
             posx = cellwidth / 3
         Next
 
+        g.Dispose()
     End Sub
     ''' <summary>
     ''' Asia square map: 8 by 9 fields, columns starting at K and rows starting at R. Same drawing
@@ -1258,6 +1296,7 @@ Public Class UCMap
         Next
         posx = 0
         posy = 0
+        p.Dispose()
         p = Pens.Black
         'draw vertical lines (column)
         cellheight = imageWorld.Height / 9
@@ -1335,6 +1374,7 @@ Public Class UCMap
             posx = cellwidth / 3
         Next
 
+        g.Dispose()
     End Sub
     ''' <summary>
     ''' North America square map: 8 by 9 fields, columns starting at A and rows starting at R. Same
@@ -1385,6 +1425,7 @@ Public Class UCMap
         Next
         posx = 0
         posy = 0
+        p.Dispose()
         p = Pens.Black
         'draw vertical lines (column)
         cellheight = imageWorld.Height / 9
@@ -1462,6 +1503,7 @@ Public Class UCMap
             posx = cellwidth / 3
         Next
 
+        g.Dispose()
     End Sub
     ''' <summary>
     ''' South America square map: 4 by 9 fields, columns starting at E and rows starting at K. Same
@@ -1512,6 +1554,7 @@ Public Class UCMap
         Next
         posx = 0
         posy = 0
+        p.Dispose()
         p = Pens.Black
         'draw vertical lines (column)
         cellheight = imageWorld.Height / 9
@@ -1589,6 +1632,7 @@ Public Class UCMap
             posx = cellwidth / 3
         Next
 
+        g.Dispose()
     End Sub
     ''' <summary>
     ''' Oceania square map. Like the Oceania field map it is drawn in two blocks, field columns N to
@@ -1642,6 +1686,7 @@ Public Class UCMap
         Next
         posx = 0
         posy = 0
+        p.Dispose()
         p = Pens.Black
         'draw vertical lines (column)
         cellheight = imageWorld.Height / 12
@@ -1784,6 +1829,7 @@ Public Class UCMap
         Next
 
 
+        g.Dispose()
     End Sub
 
 #End Region

@@ -308,55 +308,55 @@ Public Class UCMap
 
             Case UCMap.tipoAward.WAB
                 For i = 0 To nReferenceList.Count - 1
-                    ImageList.Add(My.Resources.ResWab.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                    ImageList.Add(My.Resources.ResWab.ResourceManager.GetObject(CType(nReferenceList(i), String)))
                 Next
                 Viewer.Image = Me.NewPicture(My.Resources.ResWab.WAB_map)
 
             Case UCMap.tipoAward.WABP
                 For i = 0 To nReferenceList.Count - 1
-                    ImageList.Add(My.Resources.ResWABP.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                    ImageList.Add(My.Resources.ResWABP.ResourceManager.GetObject(CType(nReferenceList(i), String)))
                 Next
                 Viewer.Image = Me.NewPicture(My.Resources.ResWABP.WABP_map)
 
             Case UCMap.tipoAward.RAAG
                 For i = 0 To nReferenceList.Count - 1
-                    ImageList.Add(My.Resources.ResRAAG.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                    ImageList.Add(My.Resources.ResRAAG.ResourceManager.GetObject(CType(nReferenceList(i), String)))
                 Next
                 Viewer.Image = Me.NewPicture(My.Resources.ResRAAG.RAAG_map)
 
             Case UCMap.tipoAward.CCA
                 For i = 0 To nReferenceList.Count - 1
-                    ImageList.Add(My.Resources.ResCCA.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                    ImageList.Add(My.Resources.ResCCA.ResourceManager.GetObject(CType(nReferenceList(i), String)))
                 Next
                 Viewer.Image = Me.NewPicture(My.Resources.ResCCA.CCA_map)
 
             Case UCMap.tipoAward.WAHUC
                 For i = 0 To nReferenceList.Count - 1
-                    ImageList.Add(My.Resources.ResWAHUC.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                    ImageList.Add(My.Resources.ResWAHUC.ResourceManager.GetObject(CType(nReferenceList(i), String)))
                 Next
                 Viewer.Image = Me.NewPicture(My.Resources.ResWAHUC.WAHUC_map)
 
             Case UCMap.tipoAward.ROMANIA
                 For i = 0 To nReferenceList.Count - 1
-                    ImageList.Add(My.Resources.ResROMANIA.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                    ImageList.Add(My.Resources.ResROMANIA.ResourceManager.GetObject(CType(nReferenceList(i), String)))
                 Next
                 Viewer.Image = Me.NewPicture(My.Resources.ResROMANIA.RO_AWD)
 
             Case UCMap.tipoAward.ATDA
                 For i = 0 To nReferenceList.Count - 1
-                    ImageList.Add(My.Resources.ResTURCHIA.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                    ImageList.Add(My.Resources.ResTURCHIA.ResourceManager.GetObject(CType(nReferenceList(i), String)))
                 Next
                 Viewer.Image = Me.NewPicture(My.Resources.ResTURCHIA.ATDA)
 
             Case UCMap.tipoAward.OK_COUNTIES_AWARD
                 For i = 0 To nReferenceList.Count - 1
-                    ImageList.Add(My.Resources.ResCzech.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                    ImageList.Add(My.Resources.ResCzech.ResourceManager.GetObject(CType(nReferenceList(i), String)))
                 Next
                 Viewer.Image = Me.NewPicture(My.Resources.ResCzech.OK)
 
             Case UCMap.tipoAward.SLOVENSKO
                 For i = 0 To nReferenceList.Count - 1
-                    ImageList.Add(My.Resources.ResSLOVENSKO.ResourceManager.GetObject(CType(nReferenceList(CType(i, Integer)), String)))
+                    ImageList.Add(My.Resources.ResSLOVENSKO.ResourceManager.GetObject(CType(nReferenceList(i), String)))
                 Next
                 Viewer.Image = Me.NewPicture(My.Resources.ResSLOVENSKO.OM)
         End Select
@@ -420,9 +420,8 @@ Public Class UCMap
                 imageWorld = Me.NewPicture(My.Resources.ResFields.OceaniaWWL)
                 Me.PaintSquaresOCEANIA()
         End Select
-        ' NewPicture always returns a Bitmap, so this cast holds.
         Dim oldImage As Image = Viewer.Image
-        Viewer.Image = CType(Me.imageWorld, Bitmap)
+        Viewer.Image = Me.imageWorld
         If oldImage IsNot Nothing AndAlso oldImage IsNot Viewer.Image Then oldImage.Dispose()
         ' Same fit-to-height as in LoadMaps.
         nZoom = (Me.PanelMap.Height / Me.Viewer.Image.Height) - 0.1
@@ -503,7 +502,7 @@ Public Class UCMap
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= CByte(1)
+            appointer -= 1
             posy += cellheight
             ' Back to the first column's label inset for the next row.
             posx = cellwidth / 3
@@ -575,7 +574,7 @@ Public Class UCMap
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= CByte(1)
+            appointer -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -645,7 +644,7 @@ Public Class UCMap
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= CByte(1)
+            appointer -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -713,7 +712,7 @@ Public Class UCMap
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= CByte(1)
+            appointer -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -782,7 +781,7 @@ Public Class UCMap
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= CByte(1)
+            appointer -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -853,7 +852,7 @@ Public Class UCMap
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= CByte(1)
+            appointer -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -929,7 +928,7 @@ Public Class UCMap
                 ' there, so both blocks keep the same inset.
                 appointerY = CType(posx, Integer)
             Next
-            appointer -= CByte(1)
+            appointer -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -937,7 +936,7 @@ Public Class UCMap
         ' the first loop, so the order of the two loops matters.
         appointer = 78
         posy = cellheight / 3
-        posx = CType(appointerY, Single)
+        posx = appointerY
 
         For appointerX = 1 To 12
             For appointerz = 1 To 4
@@ -957,9 +956,9 @@ Public Class UCMap
                 posx = posx + cellwidth
 
             Next
-            appointer -= CByte(1)
+            appointer -= 1
             posy += cellheight
-            posx = CType(appointerY, Single)
+            posx = appointerY
         Next
 
         p.Dispose()
@@ -1085,17 +1084,17 @@ Public Class UCMap
                             ' unlisted squares show the map.
                             g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
                         End If
-                        cifra1 += CType(10, Short)
+                        cifra1 += 10
                         posx += cellwidth
                     Next
                     posx = CType((imageWorld.Width / 5) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
-                    cifra2 = (cifra2 - 1)
+                    cifra2 -= 1
                 Next
-                appointer += CByte(1)
+                appointer += 1
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
         Next
 
         ' Labels go back to the field grid. They are all light gray because the fills show the
@@ -1111,7 +1110,7 @@ Public Class UCMap
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -1216,17 +1215,17 @@ Public Class UCMap
                         Else
                             g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
                         End If
-                        cifra1 += CType(10, Short)
+                        cifra1 += 10
                         posx += cellwidth
                     Next
                     posx = CType((imageWorld.Width / 6) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
-                    cifra2 = (cifra2 - 1)
+                    cifra2 -= 1
                 Next
-                appointer += CByte(1)
+                appointer += 1
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
         Next
 
         cellheight = imageWorld.Height / 11
@@ -1240,7 +1239,7 @@ Public Class UCMap
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -1345,17 +1344,17 @@ Public Class UCMap
                         Else
                             g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
                         End If
-                        cifra1 += CType(10, Short)
+                        cifra1 += 10
                         posx += cellwidth
                     Next
                     posx = CType((imageWorld.Width / 8) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
-                    cifra2 = (cifra2 - 1)
+                    cifra2 -= 1
                 Next
-                appointer += CByte(1)
+                appointer += 1
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
         Next
 
         cellheight = imageWorld.Height / 9
@@ -1369,7 +1368,7 @@ Public Class UCMap
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -1474,17 +1473,17 @@ Public Class UCMap
                         Else
                             g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
                         End If
-                        cifra1 += CType(10, Short)
+                        cifra1 += 10
                         posx += cellwidth
                     Next
                     posx = CType((imageWorld.Width / 8) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
-                    cifra2 = (cifra2 - 1)
+                    cifra2 -= 1
                 Next
-                appointer += CByte(1)
+                appointer += 1
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
         Next
 
         cellheight = imageWorld.Height / 9
@@ -1498,7 +1497,7 @@ Public Class UCMap
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -1603,17 +1602,17 @@ Public Class UCMap
                         Else
                             g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
                         End If
-                        cifra1 += CType(10, Short)
+                        cifra1 += 10
                         posx += cellwidth
                     Next
                     posx = CType((imageWorld.Width / 4) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
-                    cifra2 = (cifra2 - 1)
+                    cifra2 -= 1
                 Next
-                appointer += CByte(1)
+                appointer += 1
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
         Next
 
         cellheight = imageWorld.Height / 9
@@ -1627,7 +1626,7 @@ Public Class UCMap
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -1736,7 +1735,7 @@ Public Class UCMap
                         Else
                             g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
                         End If
-                        cifra1 += CType(10, Short)
+                        cifra1 += 10
                         posx += cellwidth
                         ' After the last field of a row this is the right edge of column R, 5 *
                         ' Width / 9 rounded to a Short, which is 500 for a 900-pixel width. The A
@@ -1746,11 +1745,11 @@ Public Class UCMap
                     posx = CType((imageWorld.Width / 9) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
-                    cifra2 = (cifra2 - 1)
+                    cifra2 -= 1
                 Next
-                appointer += CByte(1)
+                appointer += 1
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
         Next
 
         ' The A to D block must run here, before the label loop below overwrites cifra4.
@@ -1779,17 +1778,17 @@ Public Class UCMap
                         Else
                             g.FillRectangle(Brushes.Transparent, posx, posy, cellwidth, cellheight)
                         End If
-                        cifra1 += CType(10, Short)
+                        cifra1 += 10
                         posx += cellwidth
                     Next
                     posx = CType(cifra4 + (imageWorld.Width / 9) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
-                    cifra2 = (cifra2 - 1)
+                    cifra2 -= 1
                 Next
-                appointer += CByte(1)
+                appointer += 1
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
         Next
 
         cellheight = imageWorld.Height / 12
@@ -1808,13 +1807,13 @@ Public Class UCMap
                 ' block's inset.
                 cifra4 = CType(posx, Short)
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
 
         posy = cellheight / 3
-        posx = CType(cifra4, Single)
+        posx = cifra4
         appointerX = 78
 
         For appointerz = 1 To 12
@@ -1823,9 +1822,9 @@ Public Class UCMap
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= CByte(1)
+            appointerX -= 1
             posy += cellheight
-            posx = CType(cifra4, Single)
+            posx = cifra4
         Next
 
 

@@ -179,7 +179,7 @@ Public Class UCMap
     Private Sub BtnZoomOutClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnzoomout.Click
         ' The check runs before the step, so a click at exactly 0.1 still goes through and writes
         ' 0.05.
-        If nZoom < 0.1 Then Exit Sub
+        If nZoom < Viewer.MinZoom Then Exit Sub
         nZoom -= 0.05
         Viewer.CurZoom = nZoom
     End Sub
@@ -187,7 +187,7 @@ Public Class UCMap
     Private Sub BtnZoomInClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnzoomin.Click
         ' The check runs before the step, so a click at exactly 10 still goes through and writes
         ' 10.05.
-        If nZoom > 10 Then Exit Sub
+        If nZoom > Viewer.MaxZoom Then Exit Sub
         nZoom += 0.05
         Viewer.CurZoom = nZoom
     End Sub

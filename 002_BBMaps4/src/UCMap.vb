@@ -223,7 +223,7 @@ Public Class UCMap
     ''' <summary>
     ''' Saves Viewer.Image, the bitmap last composed by LoadMaps or the combo handler.
     ''' </summary>
-    Private Sub BtnPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnsave.Click
+    Private Sub BtnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnsave.Click
         ' No map has been built, for an award type without a Case in LoadMaps or before LoadMaps.
         If Me.Viewer.Image Is Nothing Then Exit Sub
         Dim SFD As New SaveFileDialog()

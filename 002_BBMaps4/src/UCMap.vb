@@ -12,7 +12,7 @@ Public Class UCMap
 
 #Region "Definizioni"
 
-    Dim imageWorld As Image
+    Dim imageGrid As Image
     ''' <summary>
     ''' Only values with a Case in LoadMaps build a map there.
     ''' </summary>
@@ -376,52 +376,52 @@ Public Class UCMap
     ''' <summary>
     ''' Each choice starts from a fresh copy of its base map made by NewPicture. Painting from an
     ''' earlier choice therefore does not remain, and the resource image is never changed. The
-    ''' painters draw on imageWorld, so it must be assigned before they run.
+    ''' painters draw on imageGrid, so it must be assigned before they run.
     ''' </summary>
     Private Sub CmbMapsLoc_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbmapsloc.SelectedIndexChanged
         Select Case cmbmapsloc.SelectedIndex
             Case 0
-                imageWorld = Me.NewPicture(My.Resources.ResFields.planisfero)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.planisfero)
                 Me.PaintFieldsWORLD()
             Case 1
-                imageWorld = Me.NewPicture(My.Resources.ResFields.EuropalargeWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.EuropalargeWWL)
                 Me.PaintFieldsEUROPE()
             Case 2
-                imageWorld = Me.NewPicture(My.Resources.ResFields.AfricaWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.AfricaWWL)
                 Me.PaintFieldsAFRICA()
             Case 3
-                imageWorld = Me.NewPicture(My.Resources.ResFields.AsiaWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.AsiaWWL)
                 Me.PaintFieldsASIA()
             Case 4
-                imageWorld = Me.NewPicture(My.Resources.ResFields.NordamWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.NordamWWL)
                 Me.PaintFieldsNORDAM()
             Case 5
-                imageWorld = Me.NewPicture(My.Resources.ResFields.SudamericaWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.SudamericaWWL)
                 Me.PaintFieldsSUDAM()
             Case 6
-                imageWorld = Me.NewPicture(My.Resources.ResFields.OceaniaWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.OceaniaWWL)
                 Me.PaintFieldsOCEANIA()
             Case 7
-                imageWorld = Me.NewPicture(My.Resources.ResFields.EuropalargeWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.EuropalargeWWL)
                 Me.PaintSquaresEUROPE()
             Case 8
-                imageWorld = Me.NewPicture(My.Resources.ResFields.AfricaWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.AfricaWWL)
                 Me.PaintSquaresAFRICA()
             Case 9
-                imageWorld = Me.NewPicture(My.Resources.ResFields.AsiaWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.AsiaWWL)
                 Me.PaintSquaresASIA()
             Case 10
-                imageWorld = Me.NewPicture(My.Resources.ResFields.NordamWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.NordamWWL)
                 Me.PaintSquaresNORDAM()
             Case 11
-                imageWorld = Me.NewPicture(My.Resources.ResFields.SudamericaWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.SudamericaWWL)
                 Me.PaintSquaresSUDAM()
             Case 12
-                imageWorld = Me.NewPicture(My.Resources.ResFields.OceaniaWWL)
+                imageGrid = Me.NewPicture(My.Resources.ResFields.OceaniaWWL)
                 Me.PaintSquaresOCEANIA()
         End Select
         Dim oldImage As Image = Viewer.Image
-        Viewer.Image = Me.imageWorld
+        Viewer.Image = Me.imageGrid
         If oldImage IsNot Nothing AndAlso oldImage IsNot Viewer.Image Then oldImage.Dispose()
         ' Same fit-to-height as in LoadMaps.
         nZoom = (Me.PanelMap.Height / Me.Viewer.Image.Height) - 0.1
@@ -436,7 +436,7 @@ Public Class UCMap
     ''' a field listed both ways shows green.
     ''' </summary>
     Private Sub PaintFieldsWORLD()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -454,14 +454,14 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 18
+        cellheight = imageGrid.Height / 18
         ' For example, a 1800 by 900 image gives cells of 100 by 50 pixels.
-        cellwidth = imageWorld.Width / 18
+        cellwidth = imageGrid.Width / 18
         ' Draws 18 lines starting at the left edge. The 19th boundary is the image's right border,
         ' so it is not drawn.
         For number = 1 To 18
@@ -516,7 +516,7 @@ Public Class UCMap
     ''' uses the same colour rule and cfm-first order as the world map, with larger labels.
     ''' </summary>
     Private Sub PaintFieldsEUROPE()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -534,13 +534,13 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 6
-        cellwidth = imageWorld.Width / 5
+        cellheight = imageGrid.Height / 6
+        cellwidth = imageGrid.Width / 5
         For number = 1 To 5
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -586,7 +586,7 @@ Public Class UCMap
     ''' Africa field map: 6 columns, H to M, and 11 rows from M at the top down to C.
     ''' </summary>
     Private Sub PaintFieldsAFRICA()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -604,13 +604,13 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 11
-        cellwidth = imageWorld.Width / 6
+        cellheight = imageGrid.Height / 11
+        cellwidth = imageGrid.Width / 6
         For number = 1 To 6
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -656,7 +656,7 @@ Public Class UCMap
     ''' Asia field map: 8 columns, K to R (Chr(75) to Chr(82)), and 9 rows from R down to J.
     ''' </summary>
     Private Sub PaintFieldsASIA()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -674,12 +674,12 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 9
-        cellwidth = imageWorld.Width / 8
+        cellheight = imageGrid.Height / 9
+        cellwidth = imageGrid.Width / 8
         For number = 1 To 8
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -724,7 +724,7 @@ Public Class UCMap
     ''' North America field map: 8 columns, A to H, and 9 rows from R down to J.
     ''' </summary>
     Private Sub PaintFieldsNORDAM()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -742,13 +742,13 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 9
-        cellwidth = imageWorld.Width / 8
+        cellheight = imageGrid.Height / 9
+        cellwidth = imageGrid.Width / 8
         For number = 1 To 8
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -794,7 +794,7 @@ Public Class UCMap
     ''' C.
     ''' </summary>
     Private Sub PaintFieldsSUDAM()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -812,13 +812,13 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 9
-        cellwidth = imageWorld.Width / 4
+        cellheight = imageGrid.Height / 9
+        cellwidth = imageGrid.Width / 4
         For number = 1 To 4
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -865,7 +865,7 @@ Public Class UCMap
     ''' R on the left, then A to D on the right. Both blocks cover 12 rows from N down to C.
     ''' </summary>
     Private Sub PaintFieldsOCEANIA()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -884,13 +884,13 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 12
-        cellwidth = imageWorld.Width / 9
+        cellheight = imageGrid.Height / 12
+        cellwidth = imageGrid.Width / 9
         For number = 1 To 9
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -974,7 +974,7 @@ Public Class UCMap
     ''' otherwise it is left unchanged.
     ''' </summary>
     Private Sub PaintSquaresEUROPE()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -999,14 +999,14 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 60
+        cellheight = imageGrid.Height / 60
         ' Ten squares per field each way: 5 fields give 50 columns and 6 fields give 60 rows.
-        cellwidth = imageWorld.Width / 50
+        cellwidth = imageGrid.Width / 50
         For number = 1 To 100
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1023,8 +1023,8 @@ Public Class UCMap
         ' Pens.Black is a shared system pen, so it must not be changed or disposed here.
         p = Pens.Black
         'draw vertical lines (column)
-        cellheight = imageWorld.Height / 6
-        cellwidth = imageWorld.Width / 5
+        cellheight = imageGrid.Height / 6
+        cellwidth = imageGrid.Width / 5
         For number = 1 To 5
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1036,8 +1036,8 @@ Public Class UCMap
         Next
 
         ' Back to square size for the fill pass.
-        cellheight = imageWorld.Height / 60
-        cellwidth = imageWorld.Width / 50
+        cellheight = imageGrid.Height / 60
+        cellwidth = imageGrid.Width / 50
         posx = 0
         posy = 0
         ' Field row letter. It starts at R at the top and drops by one per field row.
@@ -1057,8 +1057,8 @@ Public Class UCMap
                 cifra2 = 9
                 ' Each field's origin is computed from the image size rather than accumulated, so
                 ' rounding in cellwidth does not drift from field to field.
-                posx = CType((imageWorld.Width / 5) * number2, Single)
-                posy = CType((imageWorld.Height / 6) * number, Single)
+                posx = CType((imageGrid.Width / 5) * number2, Single)
+                posy = CType((imageGrid.Height / 6) * number, Single)
                 For cifra3 = 1 To 10
                     For number3 = 1 To 10
                         ' Square number = cifra1 + cifra2. cifra1 is ten times the column (0 to
@@ -1087,7 +1087,7 @@ Public Class UCMap
                         cifra1 += 10
                         posx += cellwidth
                     Next
-                    posx = CType((imageWorld.Width / 5) * number2, Single)
+                    posx = CType((imageGrid.Width / 5) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
                     cifra2 -= 1
@@ -1099,8 +1099,8 @@ Public Class UCMap
 
         ' Labels go back to the field grid. They are all light gray because the fills show the
         ' status.
-        cellheight = imageWorld.Height / 6
-        cellwidth = imageWorld.Width / 5
+        cellheight = imageGrid.Height / 6
+        cellwidth = imageGrid.Width / 5
         posx = cellwidth / 3
         posy = cellheight / 3
         appointerX = 82
@@ -1122,7 +1122,7 @@ Public Class UCMap
     ''' starting at M at the top. Same drawing order and key format as Europe.
     ''' </summary>
     Private Sub PaintSquaresAFRICA()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -1147,13 +1147,13 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 110
-        cellwidth = imageWorld.Width / 60
+        cellheight = imageGrid.Height / 110
+        cellwidth = imageGrid.Width / 60
         For number = 1 To 60
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1169,8 +1169,8 @@ Public Class UCMap
         p.Dispose()
         p = Pens.Black
         'draw vertical lines (column)
-        cellheight = imageWorld.Height / 11
-        cellwidth = imageWorld.Width / 6
+        cellheight = imageGrid.Height / 11
+        cellwidth = imageGrid.Width / 6
         For number = 1 To 6
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1181,8 +1181,8 @@ Public Class UCMap
             posy += cellheight
         Next
 
-        cellheight = imageWorld.Height / 110
-        cellwidth = imageWorld.Width / 60
+        cellheight = imageGrid.Height / 110
+        cellwidth = imageGrid.Width / 60
         posx = 0
         posy = 0
         appointerX = 77
@@ -1198,8 +1198,8 @@ Public Class UCMap
             For number2 = 0 To 5
                 cifra1 = 0
                 cifra2 = 9
-                posx = CType((imageWorld.Width / 6) * number2, Single)
-                posy = CType((imageWorld.Height / 11) * number, Single)
+                posx = CType((imageGrid.Width / 6) * number2, Single)
+                posy = CType((imageGrid.Height / 11) * number, Single)
                 For cifra3 = 1 To 10
                     For number3 = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
@@ -1218,7 +1218,7 @@ Public Class UCMap
                         cifra1 += 10
                         posx += cellwidth
                     Next
-                    posx = CType((imageWorld.Width / 6) * number2, Single)
+                    posx = CType((imageGrid.Width / 6) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
                     cifra2 -= 1
@@ -1228,8 +1228,8 @@ Public Class UCMap
             appointerX -= 1
         Next
 
-        cellheight = imageWorld.Height / 11
-        cellwidth = imageWorld.Width / 6
+        cellheight = imageGrid.Height / 11
+        cellwidth = imageGrid.Width / 6
         posx = cellwidth / 3
         posy = cellheight / 3
         appointerX = 77
@@ -1251,7 +1251,7 @@ Public Class UCMap
     ''' order and key format as Europe.
     ''' </summary>
     Private Sub PaintSquaresASIA()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -1276,13 +1276,13 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 90
-        cellwidth = imageWorld.Width / 80
+        cellheight = imageGrid.Height / 90
+        cellwidth = imageGrid.Width / 80
         For number = 1 To 80
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1298,8 +1298,8 @@ Public Class UCMap
         p.Dispose()
         p = Pens.Black
         'draw vertical lines (column)
-        cellheight = imageWorld.Height / 9
-        cellwidth = imageWorld.Width / 8
+        cellheight = imageGrid.Height / 9
+        cellwidth = imageGrid.Width / 8
         For number = 1 To 8
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1310,8 +1310,8 @@ Public Class UCMap
             posy += cellheight
         Next
 
-        cellheight = imageWorld.Height / 90
-        cellwidth = imageWorld.Width / 80
+        cellheight = imageGrid.Height / 90
+        cellwidth = imageGrid.Width / 80
         posx = 0
         posy = 0
         appointerX = 82
@@ -1327,8 +1327,8 @@ Public Class UCMap
             For number2 = 0 To 7
                 cifra1 = 0
                 cifra2 = 9
-                posx = CType((imageWorld.Width / 8) * number2, Single)
-                posy = CType((imageWorld.Height / 9) * number, Single)
+                posx = CType((imageGrid.Width / 8) * number2, Single)
+                posy = CType((imageGrid.Height / 9) * number, Single)
                 For cifra3 = 1 To 10
                     For number3 = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
@@ -1347,7 +1347,7 @@ Public Class UCMap
                         cifra1 += 10
                         posx += cellwidth
                     Next
-                    posx = CType((imageWorld.Width / 8) * number2, Single)
+                    posx = CType((imageGrid.Width / 8) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
                     cifra2 -= 1
@@ -1357,8 +1357,8 @@ Public Class UCMap
             appointerX -= 1
         Next
 
-        cellheight = imageWorld.Height / 9
-        cellwidth = imageWorld.Width / 8
+        cellheight = imageGrid.Height / 9
+        cellwidth = imageGrid.Width / 8
         posx = cellwidth / 3
         posy = cellheight / 3
         appointerX = 82
@@ -1380,7 +1380,7 @@ Public Class UCMap
     ''' drawing order and key format as Europe.
     ''' </summary>
     Private Sub PaintSquaresNORDAM()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -1405,13 +1405,13 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 90
-        cellwidth = imageWorld.Width / 80
+        cellheight = imageGrid.Height / 90
+        cellwidth = imageGrid.Width / 80
         For number = 1 To 80
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1427,8 +1427,8 @@ Public Class UCMap
         p.Dispose()
         p = Pens.Black
         'draw vertical lines (column)
-        cellheight = imageWorld.Height / 9
-        cellwidth = imageWorld.Width / 8
+        cellheight = imageGrid.Height / 9
+        cellwidth = imageGrid.Width / 8
         For number = 1 To 8
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1439,8 +1439,8 @@ Public Class UCMap
             posy += cellheight
         Next
 
-        cellheight = imageWorld.Height / 90
-        cellwidth = imageWorld.Width / 80
+        cellheight = imageGrid.Height / 90
+        cellwidth = imageGrid.Width / 80
         posx = 0
         posy = 0
         appointerX = 82
@@ -1456,8 +1456,8 @@ Public Class UCMap
             For number2 = 0 To 7
                 cifra1 = 0
                 cifra2 = 9
-                posx = CType((imageWorld.Width / 8) * number2, Single)
-                posy = CType((imageWorld.Height / 9) * number, Single)
+                posx = CType((imageGrid.Width / 8) * number2, Single)
+                posy = CType((imageGrid.Height / 9) * number, Single)
                 For cifra3 = 1 To 10
                     For number3 = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
@@ -1476,7 +1476,7 @@ Public Class UCMap
                         cifra1 += 10
                         posx += cellwidth
                     Next
-                    posx = CType((imageWorld.Width / 8) * number2, Single)
+                    posx = CType((imageGrid.Width / 8) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
                     cifra2 -= 1
@@ -1486,8 +1486,8 @@ Public Class UCMap
             appointerX -= 1
         Next
 
-        cellheight = imageWorld.Height / 9
-        cellwidth = imageWorld.Width / 8
+        cellheight = imageGrid.Height / 9
+        cellwidth = imageGrid.Width / 8
         posx = cellwidth / 3
         posy = cellheight / 3
         appointerX = 82
@@ -1509,7 +1509,7 @@ Public Class UCMap
     ''' drawing order and key format as Europe.
     ''' </summary>
     Private Sub PaintSquaresSUDAM()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -1534,13 +1534,13 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 90
-        cellwidth = imageWorld.Width / 40
+        cellheight = imageGrid.Height / 90
+        cellwidth = imageGrid.Width / 40
         For number = 1 To 40
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1556,8 +1556,8 @@ Public Class UCMap
         p.Dispose()
         p = Pens.Black
         'draw vertical lines (column)
-        cellheight = imageWorld.Height / 9
-        cellwidth = imageWorld.Width / 4
+        cellheight = imageGrid.Height / 9
+        cellwidth = imageGrid.Width / 4
         For number = 1 To 4
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1568,8 +1568,8 @@ Public Class UCMap
             posy += cellheight
         Next
 
-        cellheight = imageWorld.Height / 90
-        cellwidth = imageWorld.Width / 40
+        cellheight = imageGrid.Height / 90
+        cellwidth = imageGrid.Width / 40
         posx = 0
         posy = 0
         appointerX = 75
@@ -1585,8 +1585,8 @@ Public Class UCMap
             For number2 = 0 To 3
                 cifra1 = 0
                 cifra2 = 9
-                posx = CType((imageWorld.Width / 4) * number2, Single)
-                posy = CType((imageWorld.Height / 9) * number, Single)
+                posx = CType((imageGrid.Width / 4) * number2, Single)
+                posy = CType((imageGrid.Height / 9) * number, Single)
                 For cifra3 = 1 To 10
                     For number3 = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
@@ -1605,7 +1605,7 @@ Public Class UCMap
                         cifra1 += 10
                         posx += cellwidth
                     Next
-                    posx = CType((imageWorld.Width / 4) * number2, Single)
+                    posx = CType((imageGrid.Width / 4) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
                     cifra2 -= 1
@@ -1615,8 +1615,8 @@ Public Class UCMap
             appointerX -= 1
         Next
 
-        cellheight = imageWorld.Height / 9
-        cellwidth = imageWorld.Width / 4
+        cellheight = imageGrid.Height / 9
+        cellwidth = imageGrid.Width / 4
         posx = cellwidth / 3
         posy = cellheight / 3
         appointerX = 75
@@ -1639,7 +1639,7 @@ Public Class UCMap
     ''' key format as Europe.
     ''' </summary>
     Private Sub PaintSquaresOCEANIA()
-        Dim g As Graphics = Graphics.FromImage(Me.imageWorld)
+        Dim g As Graphics = Graphics.FromImage(Me.imageGrid)
         Dim cfm As String
         Dim ncfm As String
         Dim p As Pen
@@ -1666,13 +1666,13 @@ Public Class UCMap
 
         cellheight = 0
         cellwidth = 0
-        maxwidth = imageWorld.Width
-        maxheight = imageWorld.Height
+        maxwidth = imageGrid.Width
+        maxheight = imageGrid.Height
         p = New Pen(Color.LightGray)
 
         'draw vertical lines (columns)
-        cellheight = imageWorld.Height / 120
-        cellwidth = imageWorld.Width / 90
+        cellheight = imageGrid.Height / 120
+        cellwidth = imageGrid.Width / 90
         For number = 1 To 90
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1688,8 +1688,8 @@ Public Class UCMap
         p.Dispose()
         p = Pens.Black
         'draw vertical lines (column)
-        cellheight = imageWorld.Height / 12
-        cellwidth = imageWorld.Width / 9
+        cellheight = imageGrid.Height / 12
+        cellwidth = imageGrid.Width / 9
         For number = 1 To 9
             g.DrawLine(p, posx, 0, posx, maxheight)
             posx += cellwidth
@@ -1700,8 +1700,8 @@ Public Class UCMap
             posy += cellheight
         Next
 
-        cellheight = imageWorld.Height / 120
-        cellwidth = imageWorld.Width / 90
+        cellheight = imageGrid.Height / 120
+        cellwidth = imageGrid.Width / 90
         posx = 0
         posy = 0
         appointerX = 78
@@ -1718,8 +1718,8 @@ Public Class UCMap
             For number2 = 0 To 4
                 cifra1 = 0
                 cifra2 = 9
-                posx = CType((imageWorld.Width / 9) * number2, Single)
-                posy = CType((imageWorld.Height / 12) * number, Single)
+                posx = CType((imageGrid.Width / 9) * number2, Single)
+                posy = CType((imageGrid.Height / 12) * number, Single)
                 For cifra3 = 1 To 10
                     For number3 = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
@@ -1742,7 +1742,7 @@ Public Class UCMap
                         ' to D block is laid out from it.
                         cifra4 = CType(posx, Short)
                     Next
-                    posx = CType((imageWorld.Width / 9) * number2, Single)
+                    posx = CType((imageGrid.Width / 9) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
                     cifra2 -= 1
@@ -1761,8 +1761,8 @@ Public Class UCMap
                 cifra1 = 0
                 cifra2 = 9
                 ' Field origin for the second block: 500, 600, 700 and 800 for a 900-pixel width.
-                posx = CType(cifra4 + (imageWorld.Width / 9) * number2, Single)
-                posy = CType((imageWorld.Height / 12) * number, Single)
+                posx = CType(cifra4 + (imageGrid.Width / 9) * number2, Single)
+                posy = CType((imageGrid.Height / 12) * number, Single)
                 For cifra3 = 1 To 10
                     For number3 = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
@@ -1781,7 +1781,7 @@ Public Class UCMap
                         cifra1 += 10
                         posx += cellwidth
                     Next
-                    posx = CType(cifra4 + (imageWorld.Width / 9) * number2, Single)
+                    posx = CType(cifra4 + (imageGrid.Width / 9) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
                     cifra2 -= 1
@@ -1791,8 +1791,8 @@ Public Class UCMap
             appointerX -= 1
         Next
 
-        cellheight = imageWorld.Height / 12
-        cellwidth = imageWorld.Width / 9
+        cellheight = imageGrid.Height / 12
+        cellwidth = imageGrid.Width / 9
         posx = cellwidth / 3
         posy = cellheight / 3
         appointerX = 78

@@ -448,9 +448,9 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Byte
-        Dim appointer2 As Byte
-        Dim appointerX As Byte
+        Dim rowletter As Byte
+        Dim column As Byte
+        Dim row As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -481,28 +481,28 @@ Public Class UCMap
         posy = cellheight / 3
         ' Character code of "R", the top row letter. It drops by one per row and ends at 65, "A",
         ' after 18 rows.
-        appointer = 82
+        rowletter = 82
         cfm = ""
         ncfm = ""
 
-        For appointerX = 1 To 18
-            For appointer2 = 1 To 18
+        For row = 1 To 18
+            For column = 1 To 18
                 ' Chr(64 + 1) is "A", so columns run A to R.
-                cfm = Chr(64 + appointer2) & Chr(appointer) & "cfm"
-                ncfm = Chr(64 + appointer2) & Chr(appointer) & "ncfm"
+                cfm = Chr(64 + column) & Chr(rowletter) & "cfm"
+                ncfm = Chr(64 + column) & Chr(rowletter) & "ncfm"
                 If nReferenceList.Contains(cfm) Then
-                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 14, FontStyle.Bold), _
+                    g.DrawString(Chr(64 + column) & Chr(rowletter), New Font("Arial", 14, FontStyle.Bold), _
                      Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
                 ElseIf nReferenceList.Contains(ncfm) Then
-                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 14, FontStyle.Bold), _
+                    g.DrawString(Chr(64 + column) & Chr(rowletter), New Font("Arial", 14, FontStyle.Bold), _
                      Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
                 Else
-                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 14, FontStyle.Bold), _
+                    g.DrawString(Chr(64 + column) & Chr(rowletter), New Font("Arial", 14, FontStyle.Bold), _
                      Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= 1
+            rowletter -= 1
             posy += cellheight
             ' Back to the first column's label inset for the next row.
             posx = cellwidth / 3
@@ -528,9 +528,9 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Byte
-        Dim appointer2 As Byte
-        Dim appointerX As Byte
+        Dim rowletter As Byte
+        Dim column As Byte
+        Dim row As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -554,27 +554,27 @@ Public Class UCMap
         posx = cellwidth / 3
         posy = cellheight / 3
         ' Top row letter R. After 6 rows the last one drawn is M.
-        appointer = 82
+        rowletter = 82
         cfm = ""
         ncfm = ""
 
-        For appointerX = 1 To 6
-            For appointer2 = 1 To 5
-                cfm = Chr(71 + appointer2) & Chr(appointer) & "cfm"
-                ncfm = Chr(71 + appointer2) & Chr(appointer) & "ncfm"
+        For row = 1 To 6
+            For column = 1 To 5
+                cfm = Chr(71 + column) & Chr(rowletter) & "cfm"
+                ncfm = Chr(71 + column) & Chr(rowletter) & "ncfm"
                 If nReferenceList.Contains(cfm) Then
-                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 22, FontStyle.Bold), _
+                    g.DrawString(Chr(71 + column) & Chr(rowletter), New Font("Arial", 22, FontStyle.Bold), _
                      Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
                 ElseIf nReferenceList.Contains(ncfm) Then
-                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 22, FontStyle.Bold), _
+                    g.DrawString(Chr(71 + column) & Chr(rowletter), New Font("Arial", 22, FontStyle.Bold), _
                      Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
                 Else
-                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 22, FontStyle.Bold), _
+                    g.DrawString(Chr(71 + column) & Chr(rowletter), New Font("Arial", 22, FontStyle.Bold), _
                      Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -598,9 +598,9 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Byte
-        Dim appointer2 As Byte
-        Dim appointerX As Byte
+        Dim rowletter As Byte
+        Dim column As Byte
+        Dim row As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -624,27 +624,27 @@ Public Class UCMap
         posx = cellwidth / 3
         posy = cellheight / 3
         ' Character code of "M". The 11 rows end at 67, "C".
-        appointer = 77
+        rowletter = 77
         cfm = ""
         ncfm = ""
 
-        For appointerX = 1 To 11
-            For appointer2 = 1 To 6
-                cfm = Chr(71 + appointer2) & Chr(appointer) & "cfm"
-                ncfm = Chr(71 + appointer2) & Chr(appointer) & "ncfm"
+        For row = 1 To 11
+            For column = 1 To 6
+                cfm = Chr(71 + column) & Chr(rowletter) & "cfm"
+                ncfm = Chr(71 + column) & Chr(rowletter) & "ncfm"
                 If nReferenceList.Contains(cfm) Then
-                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                    g.DrawString(Chr(71 + column) & Chr(rowletter), New Font("Arial", 18, FontStyle.Bold), _
                      Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
                 ElseIf nReferenceList.Contains(ncfm) Then
-                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                    g.DrawString(Chr(71 + column) & Chr(rowletter), New Font("Arial", 18, FontStyle.Bold), _
                      Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
                 Else
-                    g.DrawString(Chr(71 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                    g.DrawString(Chr(71 + column) & Chr(rowletter), New Font("Arial", 18, FontStyle.Bold), _
                      Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -668,9 +668,9 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Byte
-        Dim appointer2 As Byte
-        Dim appointerX As Byte
+        Dim rowletter As Byte
+        Dim column As Byte
+        Dim row As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -692,27 +692,27 @@ Public Class UCMap
         Next
         posx = cellwidth / 3
         posy = cellheight / 3
-        appointer = 82
+        rowletter = 82
         cfm = ""
         ncfm = ""
 
-        For appointerX = 1 To 9
-            For appointer2 = 1 To 8
-                cfm = Chr(74 + appointer2) & Chr(appointer) & "cfm"
-                ncfm = Chr(74 + appointer2) & Chr(appointer) & "ncfm"
+        For row = 1 To 9
+            For column = 1 To 8
+                cfm = Chr(74 + column) & Chr(rowletter) & "cfm"
+                ncfm = Chr(74 + column) & Chr(rowletter) & "ncfm"
                 If nReferenceList.Contains(cfm) Then
-                    g.DrawString(Chr(74 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(74 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
                 ElseIf nReferenceList.Contains(ncfm) Then
-                    g.DrawString(Chr(74 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(74 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
                 Else
-                    g.DrawString(Chr(74 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(74 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -736,9 +736,9 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Byte
-        Dim appointer2 As Byte
-        Dim appointerX As Byte
+        Dim rowletter As Byte
+        Dim column As Byte
+        Dim row As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -761,27 +761,27 @@ Public Class UCMap
         Next
         posx = cellwidth / 3
         posy = cellheight / 3
-        appointer = 82
+        rowletter = 82
         cfm = ""
         ncfm = ""
 
-        For appointerX = 1 To 9
-            For appointer2 = 1 To 8
-                cfm = Chr(64 + appointer2) & Chr(appointer) & "cfm"
-                ncfm = Chr(64 + appointer2) & Chr(appointer) & "ncfm"
+        For row = 1 To 9
+            For column = 1 To 8
+                cfm = Chr(64 + column) & Chr(rowletter) & "cfm"
+                ncfm = Chr(64 + column) & Chr(rowletter) & "ncfm"
                 If nReferenceList.Contains(cfm) Then
-                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                    g.DrawString(Chr(64 + column) & Chr(rowletter), New Font("Arial", 18, FontStyle.Bold), _
                      Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
                 ElseIf nReferenceList.Contains(ncfm) Then
-                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                    g.DrawString(Chr(64 + column) & Chr(rowletter), New Font("Arial", 18, FontStyle.Bold), _
                      Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
                 Else
-                    g.DrawString(Chr(64 + appointer2) & Chr(appointer), New Font("Arial", 18, FontStyle.Bold), _
+                    g.DrawString(Chr(64 + column) & Chr(rowletter), New Font("Arial", 18, FontStyle.Bold), _
                      Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -806,9 +806,9 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Byte
-        Dim appointer2 As Byte
-        Dim appointerX As Byte
+        Dim rowletter As Byte
+        Dim column As Byte
+        Dim row As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -832,27 +832,27 @@ Public Class UCMap
         posx = cellwidth / 3
         posy = cellheight / 3
         ' Character code of "K".
-        appointer = 75
+        rowletter = 75
         cfm = ""
         ncfm = ""
 
-        For appointerX = 1 To 9
-            For appointer2 = 1 To 4
-                cfm = Chr(68 + appointer2) & Chr(appointer) & "cfm"
-                ncfm = Chr(68 + appointer2) & Chr(appointer) & "ncfm"
+        For row = 1 To 9
+            For column = 1 To 4
+                cfm = Chr(68 + column) & Chr(rowletter) & "cfm"
+                ncfm = Chr(68 + column) & Chr(rowletter) & "ncfm"
                 If nReferenceList.Contains(cfm) Then
-                    g.DrawString(Chr(68 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(68 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
                 ElseIf nReferenceList.Contains(ncfm) Then
-                    g.DrawString(Chr(68 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(68 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
                 Else
-                    g.DrawString(Chr(68 + appointer2) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(68 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 End If
                 posx = posx + cellwidth
             Next
-            appointer -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -877,10 +877,10 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointerz As Byte
-        Dim appointer As Byte
-        Dim appointerX As Byte
-        Dim appointerY As Integer
+        Dim row As Byte
+        Dim rowletter As Byte
+        Dim column As Byte
+        Dim secondblockx As Integer
 
         cellheight = 0
         cellwidth = 0
@@ -904,61 +904,61 @@ Public Class UCMap
         posx = cellwidth / 3
         posy = cellheight / 3
         ' Row letter N. Each block restarts it here.
-        appointer = 78
+        rowletter = 78
         cfm = ""
         ncfm = ""
-        appointerY = 0
-        For appointerz = 1 To 12
-            For appointerX = 1 To 5 'colonne 
-                cfm = Chr(77 + appointerX) & Chr(appointer) & "cfm"
-                ncfm = Chr(77 + appointerX) & Chr(appointer) & "ncfm"
+        secondblockx = 0
+        For row = 1 To 12
+            For column = 1 To 5 'colonne 
+                cfm = Chr(77 + column) & Chr(rowletter) & "cfm"
+                ncfm = Chr(77 + column) & Chr(rowletter) & "ncfm"
                 If nReferenceList.Contains(cfm) Then
-                    g.DrawString(Chr(77 + appointerX) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(77 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
                 ElseIf nReferenceList.Contains(ncfm) Then
-                    g.DrawString(Chr(77 + appointerX) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(77 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
                 Else
-                    g.DrawString(Chr(77 + appointerX) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(77 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 End If
                 posx = posx + cellwidth
                 ' After the fifth column this holds the x of a sixth label position, cellwidth / 3
                 ' + 5 * cellwidth, which is 533 for a 900-pixel width. The A to D block starts
                 ' there, so both blocks keep the same inset.
-                appointerY = CType(posx, Integer)
+                secondblockx = CType(posx, Integer)
             Next
-            appointer -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
-        ' Restarts the rows and y for the second block. That block relies on appointerY as set by
+        ' Restarts the rows and y for the second block. That block relies on secondblockx as set by
         ' the first loop, so the order of the two loops matters.
-        appointer = 78
+        rowletter = 78
         posy = cellheight / 3
-        posx = appointerY
+        posx = secondblockx
 
-        For appointerX = 1 To 12
-            For appointerz = 1 To 4
+        For row = 1 To 12
+            For column = 1 To 4
                 ' AscW("A") - 1 + 1 is 65, "A", so this block runs A to D.
-                cfm = Chr(AscW("A") - 1 + appointerz) & Chr(appointer) & "cfm"
-                ncfm = Chr(AscW("A") - 1 + appointerz) & Chr(appointer) & "ncfm"
+                cfm = Chr(AscW("A") - 1 + column) & Chr(rowletter) & "cfm"
+                ncfm = Chr(AscW("A") - 1 + column) & Chr(rowletter) & "ncfm"
                 If nReferenceList.Contains(cfm) Then
-                    g.DrawString(Chr(AscW("A") - 1 + appointerz) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(AscW("A") - 1 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.Green, New Point(CType(posx, Integer), CType(posy, Integer)))
                 ElseIf nReferenceList.Contains(ncfm) Then
-                    g.DrawString(Chr(AscW("A") - 1 + appointerz) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(AscW("A") - 1 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.Red, New Point(CType(posx, Integer), CType(posy, Integer)))
                 Else
-                    g.DrawString(Chr(AscW("A") - 1 + appointerz) & Chr(appointer), New Font("Arial", 12, FontStyle.Bold), _
+                    g.DrawString(Chr(AscW("A") - 1 + column) & Chr(rowletter), New Font("Arial", 12, FontStyle.Bold), _
                      Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 End If
                 posx = posx + cellwidth
 
             Next
-            appointer -= 1
+            rowletter -= 1
             posy += cellheight
-            posx = appointerY
+            posx = secondblockx
         Next
 
         p.Dispose()
@@ -986,16 +986,16 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Short
-        Dim appointer2 As Byte
-        Dim appointerX As Short
-        Dim appointerz As Byte
+        Dim columnletter As Short
+        Dim column As Byte
+        Dim rowletter As Short
+        Dim row As Byte
         Dim referencefm As String = ""
 
-        Dim number3 As Byte
+        Dim squarecolumn As Byte
         Dim cifra1 As Short
         Dim cifra2 As Short
-        Dim cifra3 As Byte
+        Dim squarerow As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -1041,9 +1041,9 @@ Public Class UCMap
         posx = 0
         posy = 0
         ' Field row letter. It starts at R at the top and drops by one per field row.
-        appointerX = 82
+        rowletter = 82
         ' Field column letter, starting at H. It is reset at the start of each field row.
-        appointer = 72
+        columnletter = 72
         cifra1 = 0
         cifra2 = 0
         referencefm = ""
@@ -1051,7 +1051,7 @@ Public Class UCMap
         ncfm = ""
 
         For number = 0 To 5
-            appointer = 72
+            columnletter = 72
             For number2 = 0 To 4
                 cifra1 = 0
                 cifra2 = 9
@@ -1059,8 +1059,8 @@ Public Class UCMap
                 ' rounding in cellwidth does not drift from field to field.
                 posx = CType((imageGrid.Width / 5) * number2, Single)
                 posy = CType((imageGrid.Height / 6) * number, Single)
-                For cifra3 = 1 To 10
-                    For number3 = 1 To 10
+                For squarerow = 1 To 10
+                    For squarecolumn = 1 To 10
                         ' Square number = cifra1 + cifra2. cifra1 is ten times the column (0 to
                         ' 90), and cifra2 counts down from 9 row by row. So the first digit is the
                         ' column from the left and the second is the row from the bottom. The
@@ -1073,8 +1073,8 @@ Public Class UCMap
                         End If
                         ' Key layout is field column letter, field row letter, two digits, then
                         ' "cfm", for example "JN37cfm".
-                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
-                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        cfm = Chr(columnletter) & Chr(rowletter) & referencefm & "cfm"
+                        ncfm = Chr(columnletter) & Chr(rowletter) & referencefm & "ncfm"
                         If nReferenceList.Contains(cfm) Then
                             g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
                         ElseIf nReferenceList.Contains(ncfm) Then
@@ -1092,9 +1092,9 @@ Public Class UCMap
                     cifra1 = 0
                     cifra2 -= 1
                 Next
-                appointer += 1
+                columnletter += 1
             Next
-            appointerX -= 1
+            rowletter -= 1
         Next
 
         ' Labels go back to the field grid. They are all light gray because the fills show the
@@ -1103,14 +1103,14 @@ Public Class UCMap
         cellwidth = imageGrid.Width / 5
         posx = cellwidth / 3
         posy = cellheight / 3
-        appointerX = 82
-        For appointerz = 1 To 6
-            For appointer2 = 1 To 5
-                g.DrawString(Chr(71 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+        rowletter = 82
+        For row = 1 To 6
+            For column = 1 To 5
+                g.DrawString(Chr(71 + column) & Chr(rowletter), New Font("Arial", 22, FontStyle.Bold), _
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -1134,16 +1134,16 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Short
-        Dim appointer2 As Byte
-        Dim appointerX As Short
-        Dim appointerz As Byte
+        Dim columnletter As Short
+        Dim column As Byte
+        Dim rowletter As Short
+        Dim row As Byte
         Dim referencefm As String = ""
 
-        Dim number3 As Byte
+        Dim squarecolumn As Byte
         Dim cifra1 As Short
         Dim cifra2 As Short
-        Dim cifra3 As Byte
+        Dim squarerow As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -1185,8 +1185,8 @@ Public Class UCMap
         cellwidth = imageGrid.Width / 60
         posx = 0
         posy = 0
-        appointerX = 77
-        appointer = 72
+        rowletter = 77
+        columnletter = 72
         cifra1 = 0
         cifra2 = 0
         referencefm = ""
@@ -1194,20 +1194,20 @@ Public Class UCMap
         ncfm = ""
 
         For number = 0 To 10
-            appointer = 72
+            columnletter = 72
             For number2 = 0 To 5
                 cifra1 = 0
                 cifra2 = 9
                 posx = CType((imageGrid.Width / 6) * number2, Single)
                 posy = CType((imageGrid.Height / 11) * number, Single)
-                For cifra3 = 1 To 10
-                    For number3 = 1 To 10
+                For squarerow = 1 To 10
+                    For squarecolumn = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
                         If referencefm.Length < 2 Then
                             referencefm = "0" & referencefm
                         End If
-                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
-                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        cfm = Chr(columnletter) & Chr(rowletter) & referencefm & "cfm"
+                        ncfm = Chr(columnletter) & Chr(rowletter) & referencefm & "ncfm"
                         If nReferenceList.Contains(cfm) Then
                             g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
                         ElseIf nReferenceList.Contains(ncfm) Then
@@ -1223,23 +1223,23 @@ Public Class UCMap
                     cifra1 = 0
                     cifra2 -= 1
                 Next
-                appointer += 1
+                columnletter += 1
             Next
-            appointerX -= 1
+            rowletter -= 1
         Next
 
         cellheight = imageGrid.Height / 11
         cellwidth = imageGrid.Width / 6
         posx = cellwidth / 3
         posy = cellheight / 3
-        appointerX = 77
-        For appointerz = 1 To 11
-            For appointer2 = 1 To 6
-                g.DrawString(Chr(71 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+        rowletter = 77
+        For row = 1 To 11
+            For column = 1 To 6
+                g.DrawString(Chr(71 + column) & Chr(rowletter), New Font("Arial", 22, FontStyle.Bold), _
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -1263,16 +1263,16 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Short
-        Dim appointer2 As Byte
-        Dim appointerX As Short
-        Dim appointerz As Byte
+        Dim columnletter As Short
+        Dim column As Byte
+        Dim rowletter As Short
+        Dim row As Byte
         Dim referencefm As String = ""
 
-        Dim number3 As Byte
+        Dim squarecolumn As Byte
         Dim cifra1 As Short
         Dim cifra2 As Short
-        Dim cifra3 As Byte
+        Dim squarerow As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -1314,8 +1314,8 @@ Public Class UCMap
         cellwidth = imageGrid.Width / 80
         posx = 0
         posy = 0
-        appointerX = 82
-        appointer = 75
+        rowletter = 82
+        columnletter = 75
         cifra1 = 0
         cifra2 = 0
         referencefm = ""
@@ -1323,20 +1323,20 @@ Public Class UCMap
         ncfm = ""
 
         For number = 0 To 8
-            appointer = 75
+            columnletter = 75
             For number2 = 0 To 7
                 cifra1 = 0
                 cifra2 = 9
                 posx = CType((imageGrid.Width / 8) * number2, Single)
                 posy = CType((imageGrid.Height / 9) * number, Single)
-                For cifra3 = 1 To 10
-                    For number3 = 1 To 10
+                For squarerow = 1 To 10
+                    For squarecolumn = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
                         If referencefm.Length < 2 Then
                             referencefm = "0" & referencefm
                         End If
-                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
-                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        cfm = Chr(columnletter) & Chr(rowletter) & referencefm & "cfm"
+                        ncfm = Chr(columnletter) & Chr(rowletter) & referencefm & "ncfm"
                         If nReferenceList.Contains(cfm) Then
                             g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
                         ElseIf nReferenceList.Contains(ncfm) Then
@@ -1352,23 +1352,23 @@ Public Class UCMap
                     cifra1 = 0
                     cifra2 -= 1
                 Next
-                appointer += 1
+                columnletter += 1
             Next
-            appointerX -= 1
+            rowletter -= 1
         Next
 
         cellheight = imageGrid.Height / 9
         cellwidth = imageGrid.Width / 8
         posx = cellwidth / 3
         posy = cellheight / 3
-        appointerX = 82
-        For appointerz = 1 To 9
-            For appointer2 = 1 To 8
-                g.DrawString(Chr(74 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+        rowletter = 82
+        For row = 1 To 9
+            For column = 1 To 8
+                g.DrawString(Chr(74 + column) & Chr(rowletter), New Font("Arial", 22, FontStyle.Bold), _
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -1392,16 +1392,16 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Short
-        Dim appointer2 As Byte
-        Dim appointerX As Short
-        Dim appointerz As Byte
+        Dim columnletter As Short
+        Dim column As Byte
+        Dim rowletter As Short
+        Dim row As Byte
         Dim referencefm As String = ""
 
-        Dim number3 As Byte
+        Dim squarecolumn As Byte
         Dim cifra1 As Short
         Dim cifra2 As Short
-        Dim cifra3 As Byte
+        Dim squarerow As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -1443,8 +1443,8 @@ Public Class UCMap
         cellwidth = imageGrid.Width / 80
         posx = 0
         posy = 0
-        appointerX = 82
-        appointer = 65
+        rowletter = 82
+        columnletter = 65
         cifra1 = 0
         cifra2 = 0
         referencefm = ""
@@ -1452,20 +1452,20 @@ Public Class UCMap
         ncfm = ""
 
         For number = 0 To 8
-            appointer = 65
+            columnletter = 65
             For number2 = 0 To 7
                 cifra1 = 0
                 cifra2 = 9
                 posx = CType((imageGrid.Width / 8) * number2, Single)
                 posy = CType((imageGrid.Height / 9) * number, Single)
-                For cifra3 = 1 To 10
-                    For number3 = 1 To 10
+                For squarerow = 1 To 10
+                    For squarecolumn = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
                         If referencefm.Length < 2 Then
                             referencefm = "0" & referencefm
                         End If
-                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
-                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        cfm = Chr(columnletter) & Chr(rowletter) & referencefm & "cfm"
+                        ncfm = Chr(columnletter) & Chr(rowletter) & referencefm & "ncfm"
                         If nReferenceList.Contains(cfm) Then
                             g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
                         ElseIf nReferenceList.Contains(ncfm) Then
@@ -1481,23 +1481,23 @@ Public Class UCMap
                     cifra1 = 0
                     cifra2 -= 1
                 Next
-                appointer += 1
+                columnletter += 1
             Next
-            appointerX -= 1
+            rowletter -= 1
         Next
 
         cellheight = imageGrid.Height / 9
         cellwidth = imageGrid.Width / 8
         posx = cellwidth / 3
         posy = cellheight / 3
-        appointerX = 82
-        For appointerz = 1 To 9
-            For appointer2 = 1 To 8
-                g.DrawString(Chr(AscW("A") - 1 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+        rowletter = 82
+        For row = 1 To 9
+            For column = 1 To 8
+                g.DrawString(Chr(AscW("A") - 1 + column) & Chr(rowletter), New Font("Arial", 22, FontStyle.Bold), _
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -1521,16 +1521,16 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Short
-        Dim appointer2 As Byte
-        Dim appointerX As Short
-        Dim appointerz As Byte
+        Dim columnletter As Short
+        Dim column As Byte
+        Dim rowletter As Short
+        Dim row As Byte
         Dim referencefm As String = ""
 
-        Dim number3 As Byte
+        Dim squarecolumn As Byte
         Dim cifra1 As Short
         Dim cifra2 As Short
-        Dim cifra3 As Byte
+        Dim squarerow As Byte
 
         cellheight = 0
         cellwidth = 0
@@ -1572,8 +1572,8 @@ Public Class UCMap
         cellwidth = imageGrid.Width / 40
         posx = 0
         posy = 0
-        appointerX = 75
-        appointer = 69
+        rowletter = 75
+        columnletter = 69
         cifra1 = 0
         cifra2 = 0
         referencefm = ""
@@ -1581,20 +1581,20 @@ Public Class UCMap
         ncfm = ""
 
         For number = 0 To 8
-            appointer = 69
+            columnletter = 69
             For number2 = 0 To 3
                 cifra1 = 0
                 cifra2 = 9
                 posx = CType((imageGrid.Width / 4) * number2, Single)
                 posy = CType((imageGrid.Height / 9) * number, Single)
-                For cifra3 = 1 To 10
-                    For number3 = 1 To 10
+                For squarerow = 1 To 10
+                    For squarecolumn = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
                         If referencefm.Length < 2 Then
                             referencefm = "0" & referencefm
                         End If
-                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
-                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        cfm = Chr(columnletter) & Chr(rowletter) & referencefm & "cfm"
+                        ncfm = Chr(columnletter) & Chr(rowletter) & referencefm & "ncfm"
                         If nReferenceList.Contains(cfm) Then
                             g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
                         ElseIf nReferenceList.Contains(ncfm) Then
@@ -1610,23 +1610,23 @@ Public Class UCMap
                     cifra1 = 0
                     cifra2 -= 1
                 Next
-                appointer += 1
+                columnletter += 1
             Next
-            appointerX -= 1
+            rowletter -= 1
         Next
 
         cellheight = imageGrid.Height / 9
         cellwidth = imageGrid.Width / 4
         posx = cellwidth / 3
         posy = cellheight / 3
-        appointerX = 75
-        For appointerz = 1 To 9
-            For appointer2 = 1 To 4
-                g.DrawString(Chr(68 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+        rowletter = 75
+        For row = 1 To 9
+            For column = 1 To 4
+                g.DrawString(Chr(68 + column) & Chr(rowletter), New Font("Arial", 22, FontStyle.Bold), _
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
@@ -1651,18 +1651,18 @@ Public Class UCMap
         Dim posy As Single = 0
         Dim maxwidth As Single
         Dim maxheight As Single
-        Dim appointer As Short
-        Dim appointer2 As Byte
-        Dim appointerX As Short
-        Dim appointerz As Byte
+        Dim columnletter As Short
+        Dim column As Byte
+        Dim rowletter As Short
+        Dim row As Byte
         Dim referencefm As String = ""
 
-        Dim number3 As Byte
+        Dim squarecolumn As Byte
         Dim cifra1 As Short
         Dim cifra2 As Short
-        Dim cifra3 As Byte
+        Dim squarerow As Byte
 
-        Dim cifra4 As Short
+        Dim secondblockx As Short
 
         cellheight = 0
         cellwidth = 0
@@ -1704,30 +1704,30 @@ Public Class UCMap
         cellwidth = imageGrid.Width / 90
         posx = 0
         posy = 0
-        appointerX = 78
-        appointer = 78
+        rowletter = 78
+        columnletter = 78
         cifra1 = 0
         cifra2 = 0
-        cifra4 = 0
+        secondblockx = 0
         referencefm = ""
         cfm = ""
         ncfm = ""
 
         For number = 0 To 11
-            appointer = 78
+            columnletter = 78
             For number2 = 0 To 4
                 cifra1 = 0
                 cifra2 = 9
                 posx = CType((imageGrid.Width / 9) * number2, Single)
                 posy = CType((imageGrid.Height / 12) * number, Single)
-                For cifra3 = 1 To 10
-                    For number3 = 1 To 10
+                For squarerow = 1 To 10
+                    For squarecolumn = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
                         If referencefm.Length < 2 Then
                             referencefm = "0" & referencefm
                         End If
-                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
-                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        cfm = Chr(columnletter) & Chr(rowletter) & referencefm & "cfm"
+                        ncfm = Chr(columnletter) & Chr(rowletter) & referencefm & "ncfm"
                         If nReferenceList.Contains(cfm) Then
                             g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
                         ElseIf nReferenceList.Contains(ncfm) Then
@@ -1740,37 +1740,37 @@ Public Class UCMap
                         ' After the last field of a row this is the right edge of column R, 5 *
                         ' Width / 9 rounded to a Short, which is 500 for a 900-pixel width. The A
                         ' to D block is laid out from it.
-                        cifra4 = CType(posx, Short)
+                        secondblockx = CType(posx, Short)
                     Next
                     posx = CType((imageGrid.Width / 9) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
                     cifra2 -= 1
                 Next
-                appointer += 1
+                columnletter += 1
             Next
-            appointerX -= 1
+            rowletter -= 1
         Next
 
-        ' The A to D block must run here, before the label loop below overwrites cifra4.
-        appointerX = 78
+        ' The A to D block must run here, before the label loop below overwrites secondblockx.
+        rowletter = 78
         For number = 0 To 11
-            appointer = 65
-            posx = cifra4
+            columnletter = 65
+            posx = secondblockx
             For number2 = 0 To 3
                 cifra1 = 0
                 cifra2 = 9
                 ' Field origin for the second block: 500, 600, 700 and 800 for a 900-pixel width.
-                posx = CType(cifra4 + (imageGrid.Width / 9) * number2, Single)
+                posx = CType(secondblockx + (imageGrid.Width / 9) * number2, Single)
                 posy = CType((imageGrid.Height / 12) * number, Single)
-                For cifra3 = 1 To 10
-                    For number3 = 1 To 10
+                For squarerow = 1 To 10
+                    For squarecolumn = 1 To 10
                         referencefm = CStr(cifra1 + cifra2)
                         If referencefm.Length < 2 Then
                             referencefm = "0" & referencefm
                         End If
-                        cfm = Chr(appointer) & Chr(appointerX) & referencefm & "cfm"
-                        ncfm = Chr(appointer) & Chr(appointerX) & referencefm & "ncfm"
+                        cfm = Chr(columnletter) & Chr(rowletter) & referencefm & "cfm"
+                        ncfm = Chr(columnletter) & Chr(rowletter) & referencefm & "ncfm"
                         If nReferenceList.Contains(cfm) Then
                             g.FillRectangle(Brushes.Lime, posx, posy, cellwidth, cellheight)
                         ElseIf nReferenceList.Contains(ncfm) Then
@@ -1781,50 +1781,50 @@ Public Class UCMap
                         cifra1 += 10
                         posx += cellwidth
                     Next
-                    posx = CType(cifra4 + (imageGrid.Width / 9) * number2, Single)
+                    posx = CType(secondblockx + (imageGrid.Width / 9) * number2, Single)
                     posy += cellheight
                     cifra1 = 0
                     cifra2 -= 1
                 Next
-                appointer += 1
+                columnletter += 1
             Next
-            appointerX -= 1
+            rowletter -= 1
         Next
 
         cellheight = imageGrid.Height / 12
         cellwidth = imageGrid.Width / 9
         posx = cellwidth / 3
         posy = cellheight / 3
-        appointerX = 78
+        rowletter = 78
 
-        For appointerz = 1 To 12
-            For appointer2 = 1 To 5
-                g.DrawString(Chr(77 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+        For row = 1 To 12
+            For column = 1 To 5
+                g.DrawString(Chr(77 + column) & Chr(rowletter), New Font("Arial", 22, FontStyle.Bold), _
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
-                ' cifra4 is reused as the label offset. After five labels it is cellwidth / 3 + 5
-                ' * cellwidth, 533 for a 900-pixel width, so the A to D labels keep the first
+                ' secondblockx is reused as the label offset. After five labels it is cellwidth / 3
+                ' + 5 * cellwidth, 533 for a 900-pixel width, so the A to D labels keep the first
                 ' block's inset.
-                cifra4 = CType(posx, Short)
+                secondblockx = CType(posx, Short)
             Next
-            appointerX -= 1
+            rowletter -= 1
             posy += cellheight
             posx = cellwidth / 3
         Next
 
         posy = cellheight / 3
-        posx = cifra4
-        appointerX = 78
+        posx = secondblockx
+        rowletter = 78
 
-        For appointerz = 1 To 12
-            For appointer2 = 1 To 4
-                g.DrawString(Chr(AscW("A") - 1 + appointer2) & Chr(appointerX), New Font("Arial", 22, FontStyle.Bold), _
+        For row = 1 To 12
+            For column = 1 To 4
+                g.DrawString(Chr(AscW("A") - 1 + column) & Chr(rowletter), New Font("Arial", 22, FontStyle.Bold), _
                  Brushes.LightGray, New Point(CType(posx, Integer), CType(posy, Integer)))
                 posx += cellwidth
             Next
-            appointerX -= 1
+            rowletter -= 1
             posy += cellheight
-            posx = cifra4
+            posx = secondblockx
         Next
 
 
